@@ -1,0 +1,63 @@
+Partial Friend Class FormA
+    Inherits System.Windows.Forms.Form
+#Region "Code généré par le Concepteur Windows Form "
+    Public WithEvents _Image6_18 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_17 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_16 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_15 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_14 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_13 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_12 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_11 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_10 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_9 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_8 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_7 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_6 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_5 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_4 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_3 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_2 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_0 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_1 As System.Windows.Forms.PictureBox
+    Public WithEvents CadreJoueur2 As System.Windows.Forms.Label
+    Public WithEvents ImageGLOBAL As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
+    Public WithEvents Image1 As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
+    Public WithEvents ImageM As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
+    Public WithEvents Image6 As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
+    Public WithEvents Label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label8 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Mask1 As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
+    Public WithEvents Mask2 As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
+    Public WithEvents Njoueur As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Rack As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
+    Public WithEvents imageJk As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
+    Public WithEvents Nouvelle As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents Autre As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents sep1 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents ouvrir As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents enregistrer As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents sep2 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents PauseChrono As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents sep10 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents quitter As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents partie As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents preferences As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents options As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents verif As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents scrabbles As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents outils As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents DetailPartie As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents LettresRestantes As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents Affichage As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents versioncomplete As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents remain1 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents contact As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents commander As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents aide As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents sep3 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents apropos As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents inte As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+#End Region
+End Class
