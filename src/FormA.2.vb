@@ -23,20 +23,19 @@ Partial Friend Class FormA
     'les 10 dernières occurence possible, le dernier corresponds à un décalage du tableau des scores
     Dim HISTORIQUE(20, 99, 2) As String 'index difficile
     ''' <summary>
-    ''' VB gives the upper bound, not the length, so JOK has three slots, indices 0 to 2. Both
-    ''' custom-colour flags start False.
+    ''' VB gives the upper bound, not the length, so JOK has three slots, indices 0 to 2.
     ''' </summary>
-    Dim JOK(2) As String, CHOIX_COULEUR_PERSO_FOND As Boolean = False, CHOIX_COULEUR_PERSO_TEXTE As Boolean = False
-    Dim AR As String = "", AC As String = "" 'anciennes coordonnées
+    Dim JOK(2) As String
+    Dim AR As String = "" 'anciennes coordonnées
     ''' <summary>
-    ''' These are Short counters. VB checks integer overflow by default, so going past 32767 throws
+    ''' A Short counter. VB checks integer overflow by default, so going past 32767 throws
     ''' OverflowException instead of wrapping.
     ''' </summary>
-    Dim NBENVOI As Short = 0, NBPASSE As Short = 0
+    Dim NBENVOI As Short = 0
     'GLOBALES PARTIE
     Dim VCOMP As Boolean = False
-    Dim NBJETONTOTAL As Short = 91 '+1 dans le rack
-    Dim VERSION_COURANTE As String = "5.30"
+    Public NBJETONTOTAL As Short = 91 '+1 dans le rack
+    Public VERSION_COURANTE As String = "5.30"
     'On sauvegarde la position des mots dans un tableau
     Dim CONTROLE_PLANE As Boolean = False
 
