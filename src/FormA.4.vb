@@ -20,7 +20,7 @@ Partial Friend Class FormA
         Image6(CASE_MULT_COURANTE).Top = YMINGRILLE + (Y - 1) * HAUTEURJETON
 
         If typeCase = "Centrale" Then
-            Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\caseCentrale.gif")
+            Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "caseCentrale.gif"))
             Image6(CASE_MULT_COURANTE).Visible = True
         End If
 
@@ -29,27 +29,27 @@ Partial Friend Class FormA
                 ' l and M hold strings, so under Option Strict Off the multiplier is stored as
                 ' "2", "3" or "4".
                 l(X, Y) = 2
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x2.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x2.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "L3"
                 l(X, Y) = 3
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x3.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x3.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "L4"
                 l(X, Y) = 4
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x4.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x4.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "M2"
                 M(X, Y) = 2
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x2.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x2.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "M3"
                 M(X, Y) = 3
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x3.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x3.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "M4"
                 M(X, Y) = 4
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x4.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x4.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
         End Select
 
@@ -63,27 +63,27 @@ Partial Friend Class FormA
         Select Case typeCase
             Case "L2"
                 l(16 - X, Y) = 2
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x2.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x2.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "L3"
                 l(16 - X, Y) = 3
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x3.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x3.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "L4"
                 l(16 - X, Y) = 4
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x4.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x4.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "M2"
                 M(16 - X, Y) = 2
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x2.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x2.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "M3"
                 M(16 - X, Y) = 3
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x3.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x3.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "M4"
                 M(16 - X, Y) = 4
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x4.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x4.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
         End Select
 
@@ -96,27 +96,27 @@ Partial Friend Class FormA
         Select Case typeCase
             Case "L2"
                 l(X, 16 - Y) = 2
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x2.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x2.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "L3"
                 l(X, 16 - Y) = 3
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x3.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x3.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "L4"
                 l(X, 16 - Y) = 4
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x4.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x4.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "M2"
                 M(X, 16 - Y) = 2
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x2.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x2.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "M3"
                 M(X, 16 - Y) = 3
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x3.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x3.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "M4"
                 M(X, 16 - Y) = 4
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x4.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x4.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
         End Select
 
@@ -129,31 +129,31 @@ Partial Friend Class FormA
         Select Case typeCase
             Case "L2"
                 l(16 - X, 16 - Y) = 2
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x2.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x2.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
             Case "L3"
                 l(16 - X, 16 - Y) = 3
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x3.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x3.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
 
             Case "L4"
                 l(16 - X, 16 - Y) = 4
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Lettre_x4.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Lettre_x4.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
 
             Case "M2"
                 M(16 - X, 16 - Y) = 2
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x2.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x2.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
 
             Case "M3"
                 M(16 - X, 16 - Y) = 3
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x3.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x3.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
 
             Case "M4"
                 M(16 - X, 16 - Y) = 4
-                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Mot_x4.bmp")
+                Image6(CASE_MULT_COURANTE).Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Mot_x4.bmp"))
                 Image6(CASE_MULT_COURANTE).Visible = True
         End Select
     End Sub

@@ -395,7 +395,7 @@ Partial Friend Class FormA
 				Image2.Image = Nothing
 			Case "2"
 				' Image.FromFile throws if this file is missing.
-				Image2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Fond_Grille.jpg")
+				Image2.Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Fond_Grille.jpg"))
 		End Select
 
 

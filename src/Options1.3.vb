@@ -240,7 +240,7 @@ Partial Friend Class Options1
                 FormA.Image2.Image = Nothing
             Case "2"
                 'marbre
-                FormA.Image2.Image = System.Drawing.Bitmap.FromFile(My.Application.Info.DirectoryPath & "\Images-Cases\Fond_Grille.jpg")
+                FormA.Image2.Image = System.Drawing.Bitmap.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images-Cases", "Fond_Grille.jpg"))
         End Select
 
         'Style jetons
