@@ -26,7 +26,7 @@ Partial Friend Class FormA
     ''' VB gives the upper bound, not the length, so JOK has three slots, indices 0 to 2.
     ''' </summary>
     Dim JOK(2) As String
-    Dim AR As String = "" 'anciennes coordonnées
+    Public AR As String = "" 'anciennes coordonnées
     ''' <summary>
     ''' A Short counter. VB checks integer overflow by default, so going past 32767 throws
     ''' OverflowException instead of wrapping.
