@@ -308,7 +308,7 @@ suivant:    nombre += 1
             Timer1.Interval = 1000
             Timer1.Enabled = True
             ' Timer gives the seconds since midnight.
-            DEBUTCHRONO = Timer
+            DEBUTCHRONO = DateAndTime.Timer
         End If
     End Sub
 
