@@ -91,7 +91,7 @@ Partial Friend Class ClsGrille
                 InitGrille(9) = "030000000000030"
                 InitGrille(10) = "001001000100100"
                 InitGrille(11) = "100400030004001"
-                InitGrille(12) = "000040010040000"
+                InitGrille(12) = "000040000040000"
                 InitGrille(13) = "040001000100040"
                 InitGrille(14) = "004000303000400"
                 InitGrille(15) = "600010060010006"
@@ -115,15 +115,15 @@ Partial Friend Class ClsGrille
                 InitGrille(1) = "600010030010006"
                 InitGrille(2) = "004000303000400"
                 InitGrille(3) = "040001000100040"
-                InitGrille(4) = "000010040010000"
+                InitGrille(4) = "000100040001000"
                 InitGrille(5) = "100040000040001"
                 InitGrille(6) = "001000000000100"
                 InitGrille(7) = "030000303000030"
-                InitGrille(8) = "600400000004006"
+                InitGrille(8) = "300400000004003"
                 InitGrille(9) = "030000303000030"
                 InitGrille(10) = "001000000000100"
                 InitGrille(11) = "100040000040001"
-                InitGrille(12) = "000010040010000"
+                InitGrille(12) = "000100040001000"
                 InitGrille(13) = "040001000100040"
                 InitGrille(14) = "004000303000400"
                 InitGrille(15) = "600010030010006"
@@ -666,7 +666,7 @@ Partial Friend Class ClsGrille
             ' x2 square, give (2 + 3) * 2 = 10.
             If tourtemp(x, lig) <> Grille(x, lig) Then
                 ' mult1=lettre mult2=mot
-                Select Case GrillePoints(x, lig)
+                Select Case If(mOrientation = "H", GrillePoints(x, lig), GrillePoints(lig, x))
                     Case 1 '"ltr2"
                         cp = 2 * cp
                     Case 2 '"ltr3"
@@ -737,7 +737,7 @@ Partial Friend Class ClsGrille
                         ' In the cross word only the new tile's square was empty on Grille, so the
                         ' bonus read at (x, lig) is the one under that tile.
                         If Grille(x, m) = "" Then
-                            Select Case GrillePoints(x, lig)
+                            Select Case If(mOrientation = "H", GrillePoints(x, lig), GrillePoints(lig, x))
                                 Case 1 '"lt2"
                                     cp = 2 * cp
                                 Case 2 '"lt3"
