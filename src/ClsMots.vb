@@ -375,8 +375,8 @@ Friend Class ClsMots
           ChrMot = Right(StrMasque, Len(StrMasque) - Len(MotComplet))
           If InStr(ChrMot, "*") = 0 Then
             If IsMotexiste(MotComplet & ChrMot) = True Then
-              If Len(MotComplet) >= IntLgMini Then
-                AjouteListe(MotComplet, StrJocker)
+              If Len(MotComplet & ChrMot) >= IntLgMini Then
+                AjouteListe(MotComplet & ChrMot, StrJocker)
               End If
             End If
           End If
