@@ -254,6 +254,7 @@ Partial Friend Class Options1
         FormA.MINICONSONE = Val(Text2.Text)
         '-------------------------------------------------
         If PARTIECHANGEE = True Or FormA.N = 0 Then
+            FormA.LANCERDEBUTJEU = True ' FormA_Activated starts the new game once the dialog closes
             FormA.JOUEUR1 = NomJoueur(1).Text
             FormA.JOUEUR2 = NomJoueur(2).Text
             ' When STATUTLICENCE is 2, the opponent is forced off and JCO is left as it was.

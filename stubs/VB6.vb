@@ -76,8 +76,14 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 
   Public Class RadioButtonArray
     Inherits BaseControlArray(Of RadioButton)
+    Public Event CheckedChanged As EventHandler
     Public Sub New(ByVal Container As IContainer)
       MyBase.New(Container)
+    End Sub
+
+    Public Shadows Sub SetIndex(ByVal Element As RadioButton, ByVal Index As Short)
+      MyBase.SetIndex(Element, Index)
+      AddHandler Element.CheckedChanged, Sub(s, e) RaiseEvent CheckedChanged(s, e)
     End Sub
   End Class
 
