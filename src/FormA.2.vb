@@ -41,7 +41,7 @@ Partial Friend Class FormA
 
     'windows state for this form
     Dim LUNCH As Boolean = False
-    Dim IMAGE_FOND As String = ""
+    Public IMAGE_FOND As String = ""
 #End Region
 
     ''' <summary>

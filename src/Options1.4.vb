@@ -27,6 +27,7 @@ Partial Friend Class Options1
 		ComboGrille.SelectedIndex = FormA.TYPEDEPLATEAU
 		If GetSetting("Autostat", "Layout", "CFG", "1") = "2" Then RadioFondg2.Checked = True Else RadioFondg1.Checked = True
 		If GetSetting("Autostat", "Layout", "STJ", "2") = "1" Then RadioButtonJetonsModernes.Checked = True Else RadioButtonJetonsClassiques.Checked = True
+		TrackBarNiveau.Value = FormA.NIVEAUJEU
 		CBJeuContreOrdi.Checked = FormA.JEUCONTREORDI
 		' The computer stays player 2 here even when the draw made it begin: OK takes the swapped
 		' pair as no change.
@@ -37,7 +38,6 @@ Partial Friend Class Options1
 			NomJoueur(1).Text = FormA.JOUEUR1
 			NomJoueur(2).Text = FormA.JOUEUR2
 		End If
-		TrackBarNiveau.Value = FormA.NIVEAUJEU
 		Check1.Checked = FormA.CHRONOACTIF
 		' DA holds the duration plus 8038, as Button1_Click saves it.
 		Duree.Text = Val(GetSetting("Autostat", "Layout", "DA", "8638")) - 8038
