@@ -54,12 +54,19 @@ Friend Module Ui
   ''' <summary>
   ''' Starts the program as Sub Main does (dictionaries, start-up, main window; the options dialog is
   ''' answered OK), on new default forms, and returns the main window once the first game is drawn.
+  ''' Each start is a first start: the settings and the log file of earlier ones are removed.
   ''' </summary>
   Public Function StartProgram() As FormA
     Dim Main As FormA = Nothing
     Run(Sub()
           Answer = Nothing
           Boxes.Clear()
+          Try
+            DeleteSetting("Autostat")
+          Catch Missing As ArgumentException
+          End Try
+          Dim LogFolder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "System")
+          If IO.Directory.Exists(LogFolder) Then IO.Directory.Delete(LogFolder, True)
           With Global.LorneBex.My.MyProject.Forms
             .FormA = Nothing
             .Form2 = Nothing
