@@ -1,10 +1,6 @@
 Option Strict Off
 Option Explicit On
+' The same box as FrmMsgbox, under the name that MyMsgbox3 uses.
 Public Class FrmMsgbox3
-	Inherits System.Windows.Forms.Form
-
-	' MyMsgbox fills Lb and the title, then shows the box modally; OK closes it.
-	Private Sub Button1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button1.Click
-		Me.Close()
-	End Sub
+	Inherits FrmMsgbox
 End Class
