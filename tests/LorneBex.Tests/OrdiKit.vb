@@ -70,7 +70,7 @@ Friend Module OrdiKit
     Return String.Concat(Squares(Pos, Length).Select(Function(P) B(P.X, P.Y)))
   End Function
 
-  ''' <summary>Lays the tiles of a move found by ClsGrille from the current rack, one by one as deplacement drops them.</summary>
+  ''' <summary>Lays the tiles of a move found by ClsGrille from the current rack, one by one as Poser lays them.</summary>
   Public Sub Lay(Main As FormA, Move As ClsMotScrabble)
     Dim B = Field(Of String(,))(Main, "B")
     Dim Places = Squares(Move.Pos, Move.Mot.Length)
@@ -79,10 +79,7 @@ Friend Module OrdiKit
       If B(P.X, P.Y) <> "" Then Continue For
       Dim Letter = UCase(Move.Mot(I))
       Dim K = Enumerable.Range(0, Main.NBJETONTOTAL).First(Function(T) Main.TESTJETONSURRACK(T, Main.HAUTDURACK) AndAlso CStr(Main.Rack(T).Tag) = Letter)
-      Main.CURINDEX = K
-      Main.XORIGINE = Main.Rack(K).Left
-      Main.YORIGINE = Main.Rack(K).Top
-      Main.deplacement(Main.XMINGRILLE + 2 + (P.X - 1) * Main.LARGEURJETON + Main.LARGEURJETON \ 2, Main.YMINGRILLE + 28 + (P.Y - 1) * Main.HAUTEURJETON + Main.HAUTEURJETON \ 2)
+      Poser(Main, K, P.X, P.Y)
     Next
   End Sub
 

@@ -52,7 +52,7 @@ End Class
 Friend Module Play
   ''' <summary>One of FormA's own arrays (B, BCOURANT, HISTORIQUE, SCORE, PLACE...).</summary>
   Public Function Tableau(Main As FormA, Nom As String) As Array
-    Return DirectCast(GetType(FormA).GetField(Nom, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Main), Array)
+    Return Field(Of Array)(Main, Nom)
   End Function
 
   Public Function Histo(Main As FormA, Champ As Integer, Coup As Integer, Optional Joueur As Integer = 1) As String
