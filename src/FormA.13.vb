@@ -122,7 +122,7 @@ Partial Friend Class FormA
                 s += 1
             End While
             Rack(RANGLETTRE).Tag = lettre
-            Rack(RANGLETTRE).Image = ImageGLOBAL(Math.Max(0, Asc(lettre) - 64)).Image
+            Rack(RANGLETTRE).Image = ImageDeLettre(lettre)
             Rack(RANGLETTRE).Left = GAUCHEDURACK + s * (LARGEURJETON - 1)
             Rack(RANGLETTRE).Top = HAUTDURACK
             Rack(RANGLETTRE).Enabled = True
@@ -146,6 +146,13 @@ Partial Friend Class FormA
         FIN_PARTIE = True
         If Not (MODEJEU = "libre" And JEUCONTREORDI And JOUEURCOURANT = "Ordi") Then FinPartie()
     End Sub
+
+    ''' <summary>
+    ''' L'image d'une lettre tirée : ImageGLOBAL(1) pour A .. (26) pour Z, (0) pour le joker "?".
+    ''' </summary>
+    Private Function ImageDeLettre(ByVal lettre As String) As Image
+        Return ImageGLOBAL(Math.Max(0, Asc(lettre) - 64)).Image
+    End Function
 
     ''' <summary>
     ''' Vrai quand le jeton k est sur le rack dont le haut est top (entre GAUCHEDURACK et LIMITERACK).
@@ -396,7 +403,7 @@ Partial Friend Class FormA
             Form2.AjouterLettreSac(CStr(Rack(k).Tag))
             Form2.RetirerLettreSac(lettre)
             Rack(k).Tag = lettre
-            Rack(k).Image = ImageGLOBAL(Math.Max(0, Asc(lettre) - 64)).Image
+            Rack(k).Image = ImageDeLettre(lettre)
         Next
         ' Le coup (N - 1 en partie normale, N sinon) vaut 0 et garde le total du coup précédent du joueur.
         If MODEJEU = "libre" Then coup = N - 1 Else coup = N

@@ -147,13 +147,13 @@ ControlError:
 				If lettre = "?" Then
 					Rack(k).Image = imageJk(Asc(montre) - 64).Image
 				Else
-					Rack(k).Image = ImageGLOBAL(Asc(lettre) - 64).Image
+					Rack(k).Image = ImageDeLettre(lettre)
 				End If
 				Rack(k).Left = XMINGRILLE + (p1 - 1) * LARGEURJETON
 				Rack(k).Top = YMINGRILLE + (p2 - 1) * HAUTEURJETON
 				Rack(k).Enabled = False
 			Else
-				Rack(k).Image = ImageGLOBAL(Math.Max(0, Asc(lettre) - 64)).Image
+				Rack(k).Image = ImageDeLettre(lettre)
 				Rack(k).Left = GAUCHEDURACK + p2 * (LARGEURJETON - 1)
 				If p1 = 2 Then Rack(k).Top = HDR2 Else Rack(k).Top = HDR1
 				PLACE(p2, p1) = 1
