@@ -473,7 +473,7 @@ Partial Friend Class FormA
         FormA.Init_FormALoad()
         splash.Close()
 
-        FormA.ShowDialog()
+        Application.Run(FormA)
 
     End Sub
     Private Sub FormA_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
