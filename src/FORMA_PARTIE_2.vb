@@ -251,6 +251,7 @@ suivant:    nombre += 1
         ' Stops the countdown so it does not tick during setup.
         Timer1.Enabled = False
         JouerSons("nouvelle")
+        Label12.Text = JOUEUR1 & " joue"
         Select Case MODEJEU
             Case "libre"
                 ' Each player's draw is made with N at 0 and then 1, so each rack is recorded

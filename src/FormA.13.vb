@@ -135,6 +135,9 @@ Partial Friend Class FormA
         If MODEJEU = "libre" Then idx = N + 1 Else idx = N
         HISTORIQUE(1, idx, 1) = tirees
         If MODEJEU = "duplicate" Then HISTORIQUE(1, idx, 2) = tirees
+        ' Le tirage finit chaque coup joué et chaque tour de tirage commun : le compteur avance.
+        NumCoup.Text = Str(Val(NumCoup.Text) + 1)
+        CoupN.Text = "Coup n°" & NumCoup.Text
         If sac = "" And gardes + Len(tirees) = 0 Then ArreterPartie()
     End Sub
 
@@ -286,9 +289,9 @@ Partial Friend Class FormA
             Next I
         End If
         N = N + 1
+        If LTest = 0 Then Tirage(NBPJ, I2, K2, jetonfou)
         NumCoup.Text = Str(N)
         CoupN.Text = "Coup n°" & Str(N)
-        If LTest = 0 Then Tirage(NBPJ, I2, K2, jetonfou)
         If FIN_PARTIE Then Exit Sub
         LancerChrono()
     End Sub

@@ -101,6 +101,8 @@ Partial Friend Class FormA
 			HISTORIQUE(0, N + 1, 1) = HISTORIQUE(0, N - 1, 1) & HISTORIQUE(1, N - 1, 1)
 			HISTORIQUE(1, N + 1, 1) = ""
 			N = N + 1
+			NumCoup.Text = Str(Val(NumCoup.Text) + 1)
+			CoupN.Text = "Coup n°" & NumCoup.Text
 			LancerChrono()
 			ChangerTrait((N))
 			Exit Sub

@@ -10,7 +10,7 @@ Public Class ComputerTests
             NewGame(Main, Main.DuplicateToolStripMenuItem)
           Loop While RackOf(Main, Main.HDR1).Contains("?")
           Assert.Equal("duplicate", Main.MODEJEU)
-          Assert.Equal("Ordi", Main.JOUEUR2)
+          Assert.Equal({"Ordi", Main.JOUEUR1 & " joue"}, {Main.JOUEUR2, Main.Label12.Text})
           ' The player lays the best move that a search with the full dictionary finds.
           Dim G = Grid(Main)
           Assert.True(G.TrouveSolution(RackOf(Main, Main.HDR1)) > 0)
@@ -35,7 +35,7 @@ Public Class ComputerTests
           Assert.Equal(Word, BoardAlong(Main, Notation, Word.Length))
           Assert.Equal(Word.Length, Field(Of String(,))(Main, "B").Cast(Of String)().Count(Function(L) L <> ""))
           ' Round 2 starts on a new rack of seven tiles.
-          Assert.Equal(2, Main.N)
+          Assert.Equal({2, "Coup n° 2"}, {CInt(Main.N), Main.CoupN.Text})
           Assert.Equal(7, RackOf(Main, Main.HDR1).Length)
         End Sub)
     ' Back to a normal game: the menu saves the mode that the next start reads.
