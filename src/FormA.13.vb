@@ -138,16 +138,18 @@ Partial Friend Class FormA
         ' Le tirage finit chaque coup joué et chaque tour de tirage commun : le compteur avance.
         NumCoup.Text = Str(Val(NumCoup.Text) + 1)
         CoupN.Text = "Coup n°" & NumCoup.Text
-        If sac = "" And gardes + Len(tirees) = 0 Then ArreterPartie()
+        ' Sac vide : la partie finit quand le rack est vide, ou en tirage commun sur un tour sans mot.
+        If sac = "" AndAlso (gardes + Len(tirees) = 0 OrElse (MODEJEU = "duplicate" AndAlso SCORE(N - 1, 1) < 1 And SCORE(N - 1, 2) < 1)) Then ArreterPartie()
     End Sub
 
     ''' <summary>
     ''' Met fin à la partie. Au tour de l'ordinateur en partie normale, ChangerTrait ou Button1_Click
-    ''' appellent FinPartie quand son coup est fini.
+    ''' appellent FinPartie quand son coup est fini ; contre l'ordinateur en tirage commun, le tour
+    ''' finit dans son coup et MDuplicate ou PasserDupli l'appellent.
     ''' </summary>
     Private Sub ArreterPartie()
         FIN_PARTIE = True
-        If Not (MODEJEU = "libre" And JEUCONTREORDI And JOUEURCOURANT = "Ordi") Then FinPartie()
+        If Not (JEUCONTREORDI And (MODEJEU = "duplicate" Or (MODEJEU = "libre" And JOUEURCOURANT = "Ordi"))) Then FinPartie()
     End Sub
 
     ''' <summary>

@@ -308,6 +308,7 @@ Partial Friend Class FormA
                     For C = 0 To NBJETONTOTAL - 1
                         If TESTJETONSURRACK(C, HAUTDURACK) Then Rack(C).Enabled = True
                     Next C
+                    If FIN_PARTIE Then FinPartie()
                 End If
             Else
                 Dim k As String
@@ -430,7 +431,7 @@ Partial Friend Class FormA
                 ' tallies.
                 Call Tirage(NBJETONS, nbvoyelle, nbconsonne, nbjoker) '---- 1er tirage suite à l'annulation
 
-                Call LancerChrono()
+                If Not FIN_PARTIE Then Call LancerChrono()
             End If
         End If
     End Sub

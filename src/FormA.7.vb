@@ -258,6 +258,7 @@ Partial Friend Class FormA
 						Rack(I).Enabled = True
 					End If
 				Next I
+				If FIN_PARTIE Then FinPartie()
 			End If
 			Exit Sub
 		End If
@@ -338,7 +339,7 @@ Partial Friend Class FormA
 			jetonposdebut(I) = 0
 		Next I
         Tirage(NBPJ, I2, K2, jetonfou)
-        LancerChrono()
+        If Not FIN_PARTIE Then LancerChrono()
 	End Sub
 	
     Public Sub RemplirCarnet()

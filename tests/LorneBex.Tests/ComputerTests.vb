@@ -43,6 +43,25 @@ Public Class ComputerTests
   End Sub
 
   <Fact>
+  Public Sub ADuplicateGameAgainstTheComputerEndsAndStaysEnded()
+    Dim Main = Program()
+    Run(Sub()
+          NewGame(Main, Main.DuplicateToolStripMenuItem)
+          Retirer(Main, Sac(Main))
+          ' The player passes every round: the computer plays its rack out, or finds no word.
+          For Round = 1 To 20
+            If Main.FIN_PARTIE Then Exit For
+            Main.Button3.PerformClick()
+            Pump(100)
+          Next
+          Assert.True(Main.FIN_PARTIE)
+          Assert.Contains(Boxes, Function(T) T.Contains("Fin de la partie"))
+          Assert.False(Main.Button1.Enabled Or Main.Button2.Enabled Or Main.Button3.Enabled Or Main.Timer1.Enabled)
+        End Sub)
+    Run(Sub() NewGame(Main, Main.PartieLibreToolStripMenuItem))
+  End Sub
+
+  <Fact>
   Public Sub InANormalGameTheComputerPlaysTheMoveItsSearchFindsAndPassesTheTurn()
     Dim Main = Program()
     Run(Sub()

@@ -160,6 +160,15 @@ Public Class GameTests
           Assert.Equal("3", Main.Label1(1).Text)
           Assert.Contains(Boxes, Function(B) B.Contains("Fin de la partie") And B.Contains(Main.JOUEUR1 & " gagne la partie"))
           Assert.False(Main.Button1.Enabled)
+          ' In "Tirage commun", once the bag is empty, a round in which nobody plays a word ends it.
+          NouvellePartie(Main, Main.DuplicateToolStripMenuItem)
+          Retirer(Main, Sac(Main))
+          Main.Button3.PerformClick()
+          Assert.False(Main.FIN_PARTIE)
+          Main.Button3.PerformClick()
+          Assert.True(Main.FIN_PARTIE)
+          Assert.Contains(Boxes, Function(B) B.Contains("Fin de la partie") And B.Contains("Égalité"))
+          Assert.False(Main.Button3.Enabled Or Main.Timer1.Enabled)
         End Sub)
   End Sub
 
