@@ -179,7 +179,8 @@ Partial Friend Class FormA
 		Dim ms As ClsMotScrabble = Nothing
 		ABORT_IA = False
 		G = GrilleDuJeu(lettres, let_rack, n_place)
-		G.DicoSimplifie = NIVEAUJEU <> 5
+		' Les mots peu usités sont interdits à Ordi si l'option le demande, sauf au niveau champion.
+		G.DicoSimplifie = CHOIXDICOSIMPLIFIE And NIVEAUJEU <> 5
 		If G.TrouveSolution(lettres) > 0 Then ms = G.GetSolution(NIVEAUJEU)
 		If ABORT_IA Then Return True
 		If ms Is Nothing Then Return False

@@ -1,12 +1,19 @@
 Partial Friend Class FormA
 	Inherits System.Windows.Forms.Form
 
-    Private Sub FormA_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
+    ''' <summary>
+    ''' Starts the new game that OK in the options dialog asked for (LANCERDEBUTJEU), once.
+    ''' </summary>
+    Public Sub LancerPartieDemandee()
         If LANCERDEBUTJEU = True Then
             LANCERDEBUTJEU = False
             initialisation(True)
             DebutJeu()
         End If
+    End Sub
+
+    Private Sub FormA_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
+        LancerPartieDemandee()
         If AR <> "" Then
 
             If NBENVOI < 20 Then

@@ -211,6 +211,9 @@ Partial Friend Class Options1
         ' Colours are stored as signed ARGB integers, so they are read back with Color.FromArgb.
         SaveSetting("Autostat", "Layout", "CPF", FormA.COULEUR_PERSO_FOND.ToArgb.ToString())
         SaveSetting("Autostat", "Layout", "CPT", FormA.COULEUR_PERSO_TEXTE.ToArgb.ToString())
+        FormA.CHOIXCOULEUR = CHOIXCOULEUR
+        FormA.IMAGE_FOND = IMAGEFOND
+        SaveSetting("Autostat", "Layout", "IMG", IMAGEFOND)
         SaveSetting("Autostat", "Layout", "CC", FormA.CHOIXCOULEUR)
         ' The colour choice is saved before it is applied. Values outside 0 to 6 leave the current
         ' palette in place.
@@ -254,7 +257,7 @@ Partial Friend Class Options1
         FormA.MINICONSONE = Val(Text2.Text)
         '-------------------------------------------------
         If PARTIECHANGEE = True Or FormA.N = 0 Then
-            FormA.LANCERDEBUTJEU = True ' FormA_Activated starts the new game once the dialog closes
+            FormA.LANCERDEBUTJEU = True ' the new game starts once the dialog closes (Options1_FormClosed)
             FormA.JOUEUR1 = NomJoueur(1).Text
             FormA.JOUEUR2 = NomJoueur(2).Text
             ' When STATUTLICENCE is 2, the opponent is forced off and JCO is left as it was.

@@ -5,6 +5,9 @@ Partial Friend Class Options1
 
 	' Noms des grilles dans l'ordre de ComboGrille et de FormA.TYPEDEPLATEAU.
 	Private ReadOnly NOMSGRILLE() As String = {"Defaut", "Etoile", "Carrefour", "Excentrique", "Losange", "Quadruples", "Megaprime", "Péripherie", "Parcimonie", "Couronne", "SansPrime"}
+	' Le thème de couleur et l'image de fond choisis, que seul OK applique et sauvegarde.
+	Dim CHOIXCOULEUR As String
+	Dim IMAGEFOND As String
 
 	''' <summary>
 	''' Opens the dialog on the current settings: FormA's values, or the saved ones that FormA
@@ -23,6 +26,8 @@ Partial Friend Class Options1
 				Option1(1).Checked = True
 		End Select
 		If FormA.MODETIRAGE = "manu" Then Option2(1).Checked = True Else Option2(0).Checked = True
+		CHOIXCOULEUR = FormA.CHOIXCOULEUR
+		IMAGEFOND = FormA.IMAGE_FOND
 		Option4(Val(FormA.CHOIXCOULEUR)).Checked = True
 		ComboGrille.SelectedIndex = FormA.TYPEDEPLATEAU
 		If GetSetting("Autostat", "Layout", "CFG", "1") = "2" Then RadioFondg2.Checked = True Else RadioFondg1.Checked = True
@@ -52,6 +57,10 @@ Partial Friend Class Options1
 		TextCouleurFond.BackColor = FormA.COULEUR_PERSO_FOND
 		TextCouleurTexte.BackColor = FormA.COULEUR_PERSO_TEXTE
 		LOADENCOURS = False
+		' L'onglet choisi avant l'ouverture (SelectTab) est la page montrée.
+		For Each Page As TabPage In TabControl1.TabPages
+			If Page Is TabControl1.SelectedTab Then Page.Show() Else Page.Hide()
+		Next
 	End Sub
 
 	' Type de partie : 0 entraînement, 1 partie normale, 2 tirage commun.
@@ -69,7 +78,12 @@ Partial Friend Class Options1
 
 	' Couleur de fond : l'indice du bouton est le thème colN que OK applique.
 	Private Sub Option4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Option4.CheckedChanged
-		If sender.Checked Then FormA.CHOIXCOULEUR = CStr(Option4.GetIndex(sender))
+		If sender.Checked Then CHOIXCOULEUR = CStr(Option4.GetIndex(sender))
+	End Sub
+
+	' OK a demandé une nouvelle partie : elle commence dès que la boîte est fermée, d'où qu'on l'ait ouverte.
+	Private Sub Options1_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+		If FormA.LANCERDEBUTJEU Then FormA.BeginInvoke(New MethodInvoker(AddressOf FormA.LancerPartieDemandee))
 	End Sub
 
 	' Fond de la grille : 1 blanc, 2 image Fond_Grille.

@@ -41,13 +41,12 @@ Partial Friend Class Options1
 		End If
 	End Sub
 
-	' Image de fond de la fenêtre de jeu : le fichier choisi va à IMAGE_FOND et sous IMG, que
+	' Image de fond de la fenêtre de jeu : le fichier choisi va, à OK, à IMAGE_FOND et sous IMG, que
 	' Init_FormALoad lit pour SetImageFond.
 	Private Sub BtRevers_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtRevers.Click
 		OpenFileDialog1.Filter = "Images (*.bmp;*.jpg;*.gif;*.png)|*.bmp;*.jpg;*.jpeg;*.gif;*.png"
 		If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-			FormA.IMAGE_FOND = OpenFileDialog1.FileName
-			SaveSetting("Autostat", "Layout", "IMG", FormA.IMAGE_FOND)
+			IMAGEFOND = OpenFileDialog1.FileName
 		End If
 	End Sub
 End Class

@@ -61,10 +61,19 @@ Public Class ComputerTests
     Run(Sub() NewGame(Main, Main.PartieLibreToolStripMenuItem))
   End Sub
 
-  <Fact>
-  Public Sub InANormalGameTheComputerPlaysTheMoveItsSearchFindsAndPassesTheTurn()
+  <Theory>
+  <InlineData(True)>
+  <InlineData(False)>
+  Public Sub InANormalGameTheComputerPlaysTheMoveItsSearchFindsAndPassesTheTurn(Simplifie As Boolean)
     Dim Main = Program()
     Run(Sub()
+          ' "Interdire à Ordi de jouer des mots peu usités", on the page that Préférences > Jeu shows.
+          Dim Montree As TabPage = Nothing
+          Preferences(Main.JeuToolStripMenuItem, Sub(Dialogue)
+                                                   Montree = Dialogue.TabControl1.TabPages.Cast(Of TabPage)().Single(Function(P) P.Visible)
+                                                   Dialogue.CheckDicoSimp.Checked = Simplifie
+                                                 End Sub)
+          Assert.Equal("TabPage3", Montree.Name)
           ' Whoever the draw names first, the player is to move: the computer has played its first
           ' move already, or plays it once the player passes.
           NewGame(Main, Main.PartieLibreToolStripMenuItem)
@@ -73,7 +82,7 @@ Public Class ComputerTests
           Assert.NotEqual("Ordi", Main.JOUEURCOURANT)
           ' The move that the computer's search finds on this board with its rack, at its level.
           Dim G = Grid(Main)
-          G.DicoSimplifie = Main.NIVEAUJEU <> 5
+          G.DicoSimplifie = Simplifie And Main.NIVEAUJEU <> 5
           Assert.True(G.TrouveSolution(RackOf(Main, OrdiTop)) > 0)
           Dim Expected = G.GetSolution(Main.NIVEAUJEU)
           Dim Before = DirectCast(Field(Of String(,))(Main, "B").Clone(), String(,))

@@ -43,6 +43,49 @@ Public Class OptionsTests
   End Sub
 
   <Fact>
+  Public Sub OkStartsTheNewGameAtOnce()
+    Dim Main = Program()
+    Run(Sub()
+          NormalGameAfterTheComputersMove(Main)
+          Preferences(Main.preferences, Sub(Dialogue) Dialogue.Option1(2).Checked = True)
+          Assert.Equal({"duplicate", "0", "0"}, {Main.MODEJEU, Main.Label1(1).Text, Main.Label1(2).Text})
+          Assert.Equal(0, Field(Of String(,))(Main, "B").Cast(Of String)().Count(Function(L) L <> ""))
+          Assert.Equal({7, 7}, {RackOf(Main, Main.HDR1).Length, CInt(Main.RANGLETTRE)})
+        End Sub)
+    Run(Sub() NewGame(Main, Main.PartieLibreToolStripMenuItem))
+  End Sub
+
+  <Fact>
+  Public Sub AnnulerLeavesTheColourAndPictureAsTheyWere()
+    Dim Main = Program()
+    Dim Image = IO.Path.Combine(Global.LorneBex.My.Application.Info.DirectoryPath, "Images-Cases", "Fond_Grille.jpg")
+    Run(Sub()
+          Dim Couleur = Main.CHOIXCOULEUR, Fait = False
+          ' Another colour and a picture chosen (its file dialog answered with a path), then Annuler.
+          Answer = Function(Box)
+                     Dim Dialogue = TryCast(Box, Options1)
+                     If Dialogue Is Nothing Then
+                       Box.Controls.OfType(Of ComboBox)().First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Image
+                       Return False
+                     End If
+                     If Fait Then Return True
+                     Fait = True
+                     Dialogue.Option4((Val(Couleur) + 1) Mod 7).Checked = True
+                     Dialogue.BeginInvoke(New Action(Sub()
+                                                       Dialogue.BtRevers.PerformClick()
+                                                       Dialogue.Button2.PerformClick()
+                                                     End Sub))
+                     Return True
+                   End Function
+          Main.AspectSonsToolStripMenuItem.PerformClick()
+          ' The next OK, with nothing changed, keeps them as they were.
+          Preferences(Main.AspectSonsToolStripMenuItem, Sub(Dialogue) Exit Sub)
+          Assert.Equal({Couleur, ""}, {Main.CHOIXCOULEUR, Main.IMAGE_FOND})
+          Assert.Equal({Couleur, ""}, {GetSetting("Autostat", "Layout", "CC"), GetSetting("Autostat", "Layout", "IMG", "")})
+        End Sub)
+  End Sub
+
+  <Fact>
   Public Sub ALevelLabelSetsTheComputersLevel()
     Dim Main = StartProgram()
     Run(Sub()

@@ -12,27 +12,10 @@ Public Class Partie
   Public Sub New()
     Main = StartProgram()
     Run(Sub()
-          Dim Fait = False
-          Answer = Function(Box)
-                     Dim Dialogue = TryCast(Box, Options1)
-                     If Dialogue Is Nothing Or Fait Then Return Dialogue IsNot Nothing
-                     Fait = True
-                     Dialogue.CBJeuContreOrdi.Checked = False
-                     Dialogue.NomJoueur(2).Text = "Thomas"
-                     ' OK clicked from the dialog's own loop: its question box is then answered as the others.
-                     Dialogue.BeginInvoke(New Action(AddressOf Dialogue.Button1.PerformClick))
-                     Return True
-                   End Function
-          Try
-            Main.preferences.PerformClick()
-          Finally
-            Answer = Nothing
-          End Try
-          ' The new game starts when the main window is active again (FormA_Activated); the window
-          ' manager does not always tell it after the dialog, so the activation is raised here.
-          Pump(300)
-          If Main.LANCERDEBUTJEU Then GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main, {EventArgs.Empty})
-          Pump(300)
+          Preferences(Main.preferences, Sub(Dialogue)
+                                          Dialogue.CBJeuContreOrdi.Checked = False
+                                          Dialogue.NomJoueur(2).Text = "Thomas"
+                                        End Sub)
           Assert.False(Main.JEUCONTREORDI)
           Assert.False(Main.LANCERDEBUTJEU)
         End Sub)
@@ -50,6 +33,30 @@ End Class
 ''' arrays read back.
 ''' </summary>
 Friend Module Play
+  ''' <summary>
+  ''' Opens the options dialog from one of its menu items, lets Choisir set it up, then clicks OK
+  ''' (Annuler when Ok is False) from the dialog's own loop; the question to give up the game
+  ''' is answered as the other boxes.
+  ''' </summary>
+  Public Sub Preferences(Menu As ToolStripMenuItem, Choisir As Action(Of Options1), Optional Ok As Boolean = True)
+    Dim Fait = False
+    Answer = Function(Box)
+               Dim Dialogue = TryCast(Box, Options1)
+               If Dialogue Is Nothing Or Fait Then Return Dialogue IsNot Nothing
+               Fait = True
+               Choisir(Dialogue)
+               Dim Bouton = If(Ok, Dialogue.Button1, Dialogue.Button2)
+               Dialogue.BeginInvoke(New Action(AddressOf Bouton.PerformClick))
+               Return True
+             End Function
+    Try
+      Menu.PerformClick()
+    Finally
+      Answer = Nothing
+    End Try
+    Pump(300)
+  End Sub
+
   ''' <summary>One of FormA's own arrays (B, BCOURANT, HISTORIQUE, SCORE, PLACE...).</summary>
   Public Function Tableau(Main As FormA, Nom As String) As Array
     Return Field(Of Array)(Main, Nom)
