@@ -4,8 +4,6 @@ Friend Class Form3
 
     Public STATLICENCE As Short
 
-    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
-
     ''' <summary>
     ''' The designer sets Font after Checked, which overwrites any style a CheckedChanged handler
     ''' applied during InitializeComponent, so the bold or regular style of the payment choices is

@@ -31,19 +31,6 @@ Partial Friend Class FormA
     Friend WithEvents Label_Torbevel As System.Windows.Forms.Label
 
 	''' <summary>
-	''' The A alias marshals every string argument as ANSI text, so a file or document path must be
-	''' representable in the system code page to reach the shell unchanged. A return value above 32
-	''' means success. A value of 32 or less is an error code, not a handle to use. An hwnd of 0
-	''' leaves any message the shell shows without an owner window.
-	''' </summary>
-	Private Declare Function ShellExecute Lib "shell32.dll"  Alias "ShellExecuteA"(ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
-	''' <summary>
-	''' This call also takes its file name as ANSI text. It returns nonzero on success and zero on
-	''' failure, for example when the file cannot be found. A failure raises no exception, so it
-	''' only shows up as silence unless the result is checked.
-	''' </summary>
-	Private Declare Function JoueWav Lib "winmm" Alias "sndPlaySoundA"(ByVal lpszSoundName As String, ByVal uFlags As Integer) As Integer '##### Déclartion de la fonction JoueWav pour jouer les sons .wav
-	''' <summary>
 	''' Every Short field in this class holds only -32768 to 32767. With Option Strict Off, an
 	''' Integer, Long or Single assigned to one is narrowed at run time. A fractional value is
 	''' rounded to the nearest even whole number, so 2.5 becomes 2 and 3.5 becomes 4. A value
