@@ -60,28 +60,21 @@ Public Class OptionsTests
     Dim Main = Program()
     Dim Image = IO.Path.Combine(Global.LorneBex.My.Application.Info.DirectoryPath, "Images-Cases", "Fond_Grille.jpg")
     Run(Sub()
-          Dim Couleur = Main.CHOIXCOULEUR, Fait = False
+          Dim Couleur = Main.CHOIXCOULEUR
           ' Another colour and a picture chosen (its file dialog answered with a path), then Annuler.
-          Answer = Function(Box)
-                     Dim Dialogue = TryCast(Box, Options1)
-                     If Dialogue Is Nothing Then
-                       Box.Controls.OfType(Of ComboBox)().First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Image
-                       Return False
-                     End If
-                     If Fait Then Return True
-                     Fait = True
-                     Dialogue.Option4((Val(Couleur) + 1) Mod 7).Checked = True
-                     Dialogue.BeginInvoke(New Action(Sub()
-                                                       Dialogue.BtRevers.PerformClick()
-                                                       Dialogue.Button2.PerformClick()
-                                                     End Sub))
-                     Return True
-                   End Function
-          Main.AspectSonsToolStripMenuItem.PerformClick()
+          Preferences(Main.AspectSonsToolStripMenuItem, Sub(Dialogue)
+                                                          Dialogue.Option4((Val(Couleur) + 1) Mod 7).Checked = True
+                                                          Answer = Function(Box)
+                                                                     If TypeOf Box Is Options1 Then Return True
+                                                                     Box.Controls.OfType(Of ComboBox)().First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Image
+                                                                     Return False
+                                                                   End Function
+                                                          Dialogue.BtRevers.PerformClick()
+                                                        End Sub, Ok:=False)
+          Assert.Equal({Couleur, ""}, {GetSetting("Autostat", "Layout", "CC"), GetSetting("Autostat", "Layout", "IMG", "")})
           ' The next OK, with nothing changed, keeps them as they were.
           Preferences(Main.AspectSonsToolStripMenuItem, Sub(Dialogue) Exit Sub)
           Assert.Equal({Couleur, ""}, {Main.CHOIXCOULEUR, Main.IMAGE_FOND})
-          Assert.Equal({Couleur, ""}, {GetSetting("Autostat", "Layout", "CC"), GetSetting("Autostat", "Layout", "IMG", "")})
         End Sub)
   End Sub
 

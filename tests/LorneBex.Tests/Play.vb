@@ -34,9 +34,9 @@ End Class
 ''' </summary>
 Friend Module Play
   ''' <summary>
-  ''' Opens the options dialog from one of its menu items, lets Choisir set it up, then clicks OK
-  ''' (Annuler when Ok is False) from the dialog's own loop; the question to give up the game
-  ''' is answered as the other boxes.
+  ''' Opens the options dialog from one of its menu items; from the dialog's own loop, Choisir sets
+  ''' it up, then OK (Annuler when Ok is False) is clicked. The question to give up the game is
+  ''' answered as the other boxes.
   ''' </summary>
   Public Sub Preferences(Menu As ToolStripMenuItem, Choisir As Action(Of Options1), Optional Ok As Boolean = True)
     Dim Fait = False
@@ -44,9 +44,10 @@ Friend Module Play
                Dim Dialogue = TryCast(Box, Options1)
                If Dialogue Is Nothing Or Fait Then Return Dialogue IsNot Nothing
                Fait = True
-               Choisir(Dialogue)
-               Dim Bouton = If(Ok, Dialogue.Button1, Dialogue.Button2)
-               Dialogue.BeginInvoke(New Action(AddressOf Bouton.PerformClick))
+               Dialogue.BeginInvoke(New Action(Sub()
+                                                 Choisir(Dialogue)
+                                                 Call If(Ok, Dialogue.Button1, Dialogue.Button2).PerformClick()
+                                               End Sub))
                Return True
              End Function
     Try
