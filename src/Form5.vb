@@ -9,9 +9,7 @@ Public Class Form5
 	Private Sub Button1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button1.Click
 		Dim Mot As String
 
-		' The list has no accents: "Été" is looked up as "ETE".
-		Mot = UCase(Trim(TextBox1.Text)).Normalize(System.Text.NormalizationForm.FormD)
-		Mot = New String(Mot.Where(Function(c) Globalization.CharUnicodeInfo.GetUnicodeCategory(c) <> Globalization.UnicodeCategory.NonSpacingMark).ToArray())
+		Mot = SansAccents(TextBox1.Text)
 		If Mot = "" Then Exit Sub
 
 		If AnaVerif Is Nothing Then

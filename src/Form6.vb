@@ -12,13 +12,14 @@ Public Class Form6
 		Dim Mot As String
 		Dim NbLettres, i As Integer
 
-		Lettres = UCase(Trim(TextBox1.Text))
+		Lettres = SansAccents(TextBox1.Text)
 		NbLettres = Len(Lettres)
 		ListBox1.Items.Clear()
 		ListBox2.Items.Clear()
 		Label1.Text = NbLettres & " lettres"
 		Label2.Text = NbLettres + 1 & " lettres"
-		If NbLettres = 0 Then Exit Sub
+		' The word engine reads A to Z and "?" only: anything else gives no word.
+		If NbLettres = 0 Or Lettres Like "*[!A-Z?]*" Then Exit Sub
 
 		If Ana Is Nothing Then
 			Ana = New ClsMots

@@ -345,9 +345,10 @@ Partial Friend Class FormA
     End Sub
 
     ''' <summary>
-    ''' Fin de partie après les tours passés que compte passer.
+    ''' Fin de partie après les tours passés que compte passer ; le chrono s'arrête avant la boîte.
     ''' </summary>
     Public Sub FinPartieSixPasser()
+        Timer1.Enabled = False
         MyMsgbox("Trop de tours passés : la partie s'arrête", "Torbevel+")
         ArreterPartie()
     End Sub

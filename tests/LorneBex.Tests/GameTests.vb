@@ -118,10 +118,16 @@ Public Class GameTests
             Main.Button3.PerformClick()
           Next
           Assert.False(Main.FIN_PARTIE)
+          ' The last box is left open until the chrono (1 s) has run out behind it: the game ends once.
+          Dim Temps = Main.TEMPS
+          Dim Ouverte = Date.Now.AddSeconds(2.5)
+          Main.TEMPS = 1
+          Answer = Function(B) Boxes.Last().Contains("Trop de tours passés") And Date.Now < Ouverte
           Main.Button3.PerformClick()
+          Main.TEMPS = Temps
           Assert.True(Main.FIN_PARTIE)
           Assert.Contains(Boxes, Function(B) B.Contains("Trop de tours passés"))
-          Assert.Contains(Boxes, Function(B) B.Contains("Fin de la partie"))
+          Assert.Single(Boxes, Function(B) B.Contains("Fin de la partie"))
         End Sub)
   End Sub
 

@@ -44,6 +44,14 @@ Public Class ToolTests
           Assert.Equal({"DORMEURS (S)", "REMORDUE (E)", "REMORDUS (S)", "REMOUDRA (A)", "REMOUDRE (E)"}, Box.ListBox2.Items.Cast(Of String)().OrderBy(Function(W) W))
           Assert.Equal("7 lettres", Box.Label1.Text)
           Assert.Equal("8 lettres", Box.Label2.Text)
+          ' Accents are folded as "Vérifier un mot" does; anything else outside A-Z gives no word.
+          Dim Listes = Function(Typed As String)
+                         Box.TextBox1.Text = Typed
+                         Box.Button1.PerformClick()
+                         Return String.Join(",", Box.ListBox1.Items.Cast(Of String)().Concat(Box.ListBox2.Items.Cast(Of String)()))
+                       End Function
+          Assert.Contains("ETE", Listes("été").Split(","c))
+          Assert.Equal({Listes("ETE"), "", ""}, {Listes("été"), Listes("ab1"), Listes("e t")})
           Box.Button2.PerformClick()
         End Sub)
   End Sub
