@@ -681,15 +681,16 @@ Partial Friend Class FormA
     End Sub
     ''' <summary>
     ''' True only for HTTP 200. GetResponse throws a WebException for error statuses, so those
-    ''' return False as well.
+    ''' return False as well. A time-out ms above 0 bounds the request and the reading.
     ''' </summary>
-    Public Function accespage(ByVal url As String) As Boolean
+    Public Function accespage(ByVal url As String, Optional ByVal ms As Integer = 0) As Boolean
         Dim req As HttpWebRequest
         Dim res As HttpWebResponse
         Dim retourne As Boolean
         retourne = False
         Try
             req = HttpWebRequest.Create(url)
+            If ms > 0 Then req.Timeout = ms : req.ReadWriteTimeout = ms
             res = req.GetResponse()
 
             If res.StatusCode = HttpStatusCode.OK Then

@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports System.Net
 Partial Friend Class FormA
 	Inherits System.Windows.Forms.Form
 
@@ -170,22 +169,7 @@ ControlError:
 	''' error status, a time-out or no network.
 	''' </summary>
 	Public Function accespageTimeOut(ByVal url As String, ByVal ms As Integer) As Boolean
-		Dim req As HttpWebRequest
-		Dim res As HttpWebResponse
-		Dim retourne As Boolean
-		retourne = False
-		Try
-			req = HttpWebRequest.Create(url)
-			req.Timeout = ms
-			req.ReadWriteTimeout = ms
-			res = req.GetResponse()
-			If res.StatusCode = HttpStatusCode.OK Then
-				retourne = True
-			End If
-			res.Close()
-		Catch ex As Exception
-		End Try
-		Return retourne
+		Return accespage(url, ms)
 	End Function
 
 	''' <summary>

@@ -66,35 +66,10 @@ Partial Friend Class Options1
         CHOIXMODEGRILLE = ComboGrille.SelectedIndex
         TYPEPLATEAU = ComboGrille.SelectedIndex
         FormA.TYPEDEPLATEAU = TYPEPLATEAU
-        Select Case TYPEPLATEAU
-            Case 0
-                FormA.GrillePlateau_par_defaut()
-            Case 1
-                FormA.GrilleEtoile()
-            Case 2
-                FormA.GrilleCarrefour()
-            Case 3
-                FormA.GrilleExcentrique()
-            Case 4
-                FormA.GrilleLosange()
-            Case 5
-                FormA.GrilleMot_quadruples()
-            Case 6
-                FormA.GrilleMegaprime()
-            Case 7
-                FormA.GrillePeripherie()
-            Case 8
-                FormA.GrilleParcimonie()
-            Case 9
-                FormA.GrilleCouronne()
-            Case 10
-                FormA.GrilleSans_Prime()
-            ' Any index outside 0 to 10, including -1 when nothing is selected, falls back to
-            ' Etoile and sets TYPEDEPLATEAU to 1. CP below still stores the raw index.
-            Case Else
-                FormA.GrilleEtoile()
-                FormA.TYPEDEPLATEAU = 1
-        End Select 'fin grille
+        PoserGrille(TYPEPLATEAU)
+        ' Any index outside 0 to 10, including -1 when nothing is selected, falls back to
+        ' Etoile and sets TYPEDEPLATEAU to 1. CP below still stores the raw index.
+        If TYPEPLATEAU < 0 Or TYPEPLATEAU > 10 Then FormA.TYPEDEPLATEAU = 1
         SaveSetting("Autostat", "Layout", "CP", CHOIXMODEGRILLE)
         ' Comparing the Short with "0" and the other string cases relies on implicit conversion. A
         ' value outside 0 to 2 leaves MODEJEU and the board configuration unchanged.
