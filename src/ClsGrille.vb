@@ -357,7 +357,7 @@ Partial Friend Class ClsGrille
             End If
         Else
             IntOrientation = 2
-            If Asc(Right(StrPos, 1)) < 65 And Asc(Right(StrPos, 1)) > 79 Then
+            If Asc(Right(StrPos, 1)) < 65 Or Asc(Right(StrPos, 1)) > 79 Then
                 Exit Function
             Else
                 col = Asc(Right(StrPos, 1)) - 65
@@ -398,6 +398,7 @@ Partial Friend Class ClsGrille
                 Next
             End If
         End If
+        PlacerMot = True
 
     End Function
 
@@ -409,7 +410,7 @@ Partial Friend Class ClsGrille
         If Asc(Left(StrPosition, 1)) >= 65 And Asc(Left(StrPosition, 1)) <= 79 Then
             GetLigne = CShort(Asc(Left(StrPosition, 1)) - 65)
         Else
-            If Asc(Right(StrPosition, 1)) < 65 And Asc(Right(StrPosition, 1)) > 79 Then
+            If Asc(Right(StrPosition, 1)) < 65 Or Asc(Right(StrPosition, 1)) > 79 Then
                 Exit Function
             Else
                 GetLigne = CShort(Asc(Right(StrPosition, 1)) - 65)
@@ -428,7 +429,7 @@ Partial Friend Class ClsGrille
             End If
             GetColonne = CShort(Val(Right(StrPosition, StrPosition.Length - 1)) - 1)
         Else
-            If Asc(Right(StrPosition, 1)) < 65 And Asc(Right(StrPosition, 1)) > 79 Then
+            If Asc(Right(StrPosition, 1)) < 65 Or Asc(Right(StrPosition, 1)) > 79 Then
                 Exit Function
             Else
                 If Val(Left(StrPosition, StrPosition.Length - 1)) < 1 Or Val(Left(StrPosition, StrPosition.Length - 1)) > 15 Then
@@ -457,15 +458,17 @@ Partial Friend Class ClsGrille
             IntOrientation = 1
             j = Asc(Left(StrPosition, 1)) - 65
             StrPosition = Right(StrPosition, StrPosition.Length - 1)
+            If Val(StrPosition) < 1 Or Val(StrPosition) > 15 Then Exit Function
             i = CShort(Val(StrPosition) - 1)
         Else
             IntOrientation = 2
-            If Asc(Right(StrPosition, 1)) < 65 And Asc(Right(StrPosition, 1)) > 79 Then
+            If Asc(Right(StrPosition, 1)) < 65 Or Asc(Right(StrPosition, 1)) > 79 Then
                 Exit Function
             Else
                 j = Asc(Right(StrPosition, 1)) - 65
             End If
             StrPosition = Left(StrPosition, StrPosition.Length - 1)
+            If Val(StrPosition) < 1 Or Val(StrPosition) > 15 Then Exit Function
             i = CShort(Val(StrPosition) - 1)
         End If
 
@@ -918,6 +921,7 @@ Partial Friend Class ClsGrille
         For c = 1 To CShort(strAjouteJoker.Length)
             StrTmp = Mid(strAjouteJoker, c, 1)
             CompteurLettresMotPossede = 0
+            CompteurLettresMotUtile = 0
             For i = 1 To CShort(StrLettres.Length)
                 If Mid(StrLettres, i, 1) = StrTmp Then
                     CompteurLettresMotPossede += 1

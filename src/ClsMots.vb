@@ -386,8 +386,10 @@ Friend Class ClsMots
   End Sub
   ''' <summary>
   ''' Writes at PtrResultat and advances it; wildcard letters follow in brackets, as "CHAT (H)".
+  ''' Past MAXMOTS results the word is dropped.
   ''' </summary>
   Private Sub AjouteListe(ByRef StrMot As String, Optional ByRef StrJocker As String = "")
+    If PtrResultat > UBound(TabResultat) Then Exit Sub
     If StrJocker <> "" Then
       TabResultat(PtrResultat) = StrMot & " (" & StrJocker & ")"
     Else

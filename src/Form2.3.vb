@@ -170,6 +170,7 @@ Partial Friend Class Form2
 
         'Image23
         Image23(0).Image = FormA.ImageGLOBAL(23).Image
+        Image23(0).Size = New Size(42, 43)
         Image23(0).SizeMode = PictureBoxSizeMode.StretchImage
 
         'Image24

@@ -20,7 +20,8 @@ Partial Friend Class FormA
         If PauseChrono.Checked = False And Timer1.Enabled = True Then
 			SPause()
 		End If
-		' Any error while opening leaves the game as it is and exits without a message.
+		' An error before a file is chosen leaves the game as it is; once initialisation has
+		' reset the game, a failed load is reported and a new game starts (ControlError).
 		On Error GoTo ControlError
 		
 		Dim fichier As String
@@ -39,6 +40,7 @@ Partial Friend Class FormA
             OpenFile(fichier)
 			' When the load is cancelled, a new game starts instead of keeping a half-loaded one.
 			If CCANCEL = True Then
+                MyMsgbox("Impossible d'ouvrir la partie " & fichier, "désolé")
                 DebutJeu()
                 Exit Sub
             End If
@@ -78,7 +80,10 @@ Partial Friend Class FormA
 		Exit Sub
 		
 ControlError: 
-
+        If fichier <> "" Then
+            MyMsgbox("Impossible d'ouvrir la partie " & fichier, "désolé")
+            DebutJeu()
+        End If
 	End Sub
 	
 	
@@ -244,12 +249,12 @@ ControlError:
     End Sub
 
     Private Sub Rack_GiveFeedback(ByVal sender As System.Object, ByVal e As System.Windows.Forms.GiveFeedbackEventArgs) Handles Rack.GiveFeedback
-        Dim c As Cursor
+        Static c As Cursor
 
         ' The custom drag cursor is used only if DRAGMOVE.CUR is in the program folder. Otherwise
-        ' the default cursors stay.
+        ' the default cursors stay. It is loaded once and kept for every later drag.
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath() & "\DRAGMOVE.CUR") Then
-            c = New Cursor(My.Application.Info.DirectoryPath() & "\DRAGMOVE.CUR")
+            If c Is Nothing Then c = New Cursor(My.Application.Info.DirectoryPath() & "\DRAGMOVE.CUR")
             e.UseDefaultCursors = False
             Cursor.Current = c
         End If
@@ -702,6 +707,7 @@ ControlError:
                         options.Enabled = False
 
                         JeuOrdi_Libre()
+                        BOUTON_VALIDATION = False
 
                         Button2.Enabled = True
                         Button3.Enabled = True

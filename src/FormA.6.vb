@@ -145,6 +145,7 @@ Partial Friend Class FormA
         M_Box.Text = titre
         M_Box.ShowDialog(Me)
         M_Box.BringToFront()
+        M_Box.Dispose()
     End Sub
 
     ''' <summary>
@@ -158,6 +159,7 @@ Partial Friend Class FormA
         M_Box.Text = titre
         M_Box.ShowDialog(Me)
         M_Box.BringToFront()
+        M_Box.Dispose()
     End Sub
     ''' <summary>
     ''' This is the same as MyMsgbox3 but uses FrmMsgbox, which must also expose Lb.
@@ -170,6 +172,7 @@ Partial Friend Class FormA
         M_Box.Text = titre
         M_Box.ShowDialog(Me)
         M_Box.BringToFront()
+        M_Box.Dispose()
     End Sub
     Sub col5()
         Dim I As Short
@@ -334,6 +337,7 @@ Partial Friend Class FormA
         Label9.ForeColor = Color.DarkGreen
         Label12.ForeColor = Color.DarkGreen
         PictureSite.BackColor = Color.WhiteSmoke
+        Label2.BackColor = Color.White
 
     End Sub
     Sub col3()

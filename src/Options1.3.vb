@@ -30,9 +30,6 @@ Partial Friend Class Options1
         '------------------------------------------------------------------
         System.Windows.Forms.Application.DoEvents()
         IOK = True
-        ' The game mode is stored before the abandon question, so it stays saved even if the
-        ' player answers No below.
-        SaveSetting("Autostat", "Layout", "JMD", CHOIXMODEJEU)
         ' Mode codes are 0 training, 1 libre and 2 duplicate. Any mismatch with the current mode
         ' counts as a new game.
         If (FormA.MODEJEU = "training" And CHOIXMODEJEU <> 0) Or (FormA.MODEJEU = "libre" And CHOIXMODEJEU <> 1) Or (FormA.MODEJEU = "duplicate" And CHOIXMODEJEU <> 2) Then
@@ -54,8 +51,7 @@ Partial Friend Class Options1
             End If
         End If
         ' The question is asked only while a game is running (N > 0) and something above changed.
-        ' Answering No leaves the dialog open with nothing after this point saved, but JMD was
-        ' already written above.
+        ' Answering No leaves the dialog open with nothing after this point saved.
         If FormA.N > 0 And PARTIECHANGEE = True Then
             If MsgBox("Souhaitez-vous abandonner la partie en cours", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Nouvelle partie") = MsgBoxResult.No Then
                 PARTIECHANGEE = False
@@ -73,6 +69,7 @@ Partial Friend Class Options1
         SaveSetting("Autostat", "Layout", "CP", CHOIXMODEGRILLE)
         ' Comparing the Short with "0" and the other string cases relies on implicit conversion. A
         ' value outside 0 to 2 leaves MODEJEU and the board configuration unchanged.
+        SaveSetting("Autostat", "Layout", "JMD", CHOIXMODEJEU)
         Select Case CHOIXMODEJEU
             Case "0"
                 'Mode Training

@@ -106,6 +106,33 @@ Public Class ComputerTests
   End Sub
 
   <Fact>
+  Public Sub WhenTheComputersReplayedMoveEndsTheGameTheNextGamesChronoRuns()
+    Dim Main = Program()
+    Run(Sub()
+          ' The computer's move undone, JOUER has it play again: with the bag empty and E and T
+          ' left on its rack, its first move lays both and ends the game.
+          NormalGameAfterTheComputersMove(Main)
+          Main.Button5.PerformClick()
+          Assert.Equal("Ordi", Main.JOUEURCOURANT)
+          Donner(Main, "ET")
+          Retirer(Main, Sac(Main))
+          Dim Place = Tableau(Main, "PLACE")
+          For Each I In Tuiles(Main).Skip(2)
+            Place.SetValue(CShort(0), CInt((Main.Rack(I).Left - Main.GAUCHEDURACK) / (Main.LARGEURJETON - 1)), CInt(Main.NUMRACK))
+            Main.Rack(I).Left = 3000
+            Main.Rack(I).Visible = False
+          Next
+          Main.Button1.PerformClick()
+          Assert.True(Main.FIN_PARTIE)
+          ' The chrono of the next game counts down.
+          NewGame(Main, Main.EntraînementToolStripMenuItem)
+          Pump(2500)
+          Assert.True(Val(Main.chrono.Text) < Main.TEMPS, Main.chrono.Text)
+        End Sub)
+    Run(Sub() NewGame(Main, Main.PartieLibreToolStripMenuItem))
+  End Sub
+
+  <Fact>
   Public Sub TheMoveLogShowsTheComputersMove()
     Dim Main = Program()
     Run(Sub()

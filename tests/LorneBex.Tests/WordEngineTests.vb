@@ -72,6 +72,9 @@ Public Class WordEngineTests
                         Assert.Equal("A"c, W(2))
                         Assert.True(Ana.IsMotexiste(W))
                       End Sub)
+    ' The set used up, the fixed letters that end the mask end the word.
+    Ana.AnaGrammSelonMasque("*HAT", "C", 4)
+    Assert.Contains("CHAT", Results())
   End Sub
 
   <Fact>

@@ -76,11 +76,14 @@ Public Class ZoneSearchTests
     Dim Found = Moves("ta?", Busy)
     Assert.NotEmpty(Found)
     Dim Ana As New ClsMots With {.Dictionnaire = Dico}
+    Dim Grid As ClsGrille = Nothing
+    Run(Sub() Grid = New ClsGrille)
     For Each Move In Found
       Dim Parts = Move.Split(" "c), Word = Parts(1)
       ' PlacerMot reads "H4" across row H from column 4 and "4H" down; the word fits on the board
       ' and is the whole run of letters on its line.
       Assert.Matches("^([A-O]([1-9]|1[0-5])|([1-9]|1[0-5])[A-O])$", Parts(0))
+      Assert.True(Grid.PlacerMot(New ClsMotScrabble With {.Mot = Word, .Pos = Parts(0)}), Move)
       Dim Places = Squares(Parts(0), Word.Length)
       Dim Across = Places(0).Y = Places(Places.Count - 1).Y
       Dim Before = If(Across, New Drawing.Point(Places(0).X - 1, Places(0).Y), New Drawing.Point(Places(0).X, Places(0).Y - 1))
