@@ -116,12 +116,7 @@ Public Class ComputerTests
           Assert.Equal("Ordi", Main.JOUEURCOURANT)
           Donner(Main, "ET")
           Retirer(Main, Sac(Main))
-          Dim Place = Tableau(Main, "PLACE")
-          For Each I In Tuiles(Main).Skip(2)
-            Place.SetValue(CShort(0), CInt((Main.Rack(I).Left - Main.GAUCHEDURACK) / (Main.LARGEURJETON - 1)), CInt(Main.NUMRACK))
-            Main.Rack(I).Left = 3000
-            Main.Rack(I).Visible = False
-          Next
+          Sortir(Main, 2)
           Main.Button1.PerformClick()
           Assert.True(Main.FIN_PARTIE)
           ' The chrono of the next game counts down.

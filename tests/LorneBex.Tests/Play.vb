@@ -168,12 +168,12 @@ Friend Module Play
   End Function
 
   ''' <summary>
-  ''' The tiles of the current rack leave it as if played, their slots freed; they lie hidden at
-  ''' Left 3000.
+  ''' The tiles of the current rack leave it as if played, but for the first Garder in slot order,
+  ''' their slots freed; they lie hidden at Left 3000.
   ''' </summary>
-  Public Sub Sortir(Main As FormA)
+  Public Sub Sortir(Main As FormA, Optional Garder As Integer = 0)
     Dim Place = Tableau(Main, "PLACE")
-    For Each I In Tuiles(Main)
+    For Each I In Tuiles(Main).Skip(Garder)
       Place.SetValue(CShort(0), CInt((Main.Rack(I).Left - Main.GAUCHEDURACK) / (Main.LARGEURJETON - 1)), CInt(Main.NUMRACK))
       Main.Rack(I).Left = 3000
       Main.Rack(I).Visible = False
