@@ -2,10 +2,10 @@ Partial Class FormA
 	Inherits System.Windows.Forms.Form
 	
 	'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
-	'Elle peut Ãªtre modifiÃ©e à l'aide du Concepteur Windows Form.  
+	'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
 	'Ne la modifiez pas à l'aide de l'éditeur de code.
 	<System.Diagnostics.DebuggerStepThrough()>  _
-	Private Sub InitializeComponentPart6()
+	Private Sub EndInitializeComponent()
 		CType(Me._Rack_26, System.ComponentModel.ISupportInitialize).EndInit
 		CType(Me._Rack_25, System.ComponentModel.ISupportInitialize).EndInit
 		CType(Me._Rack_24, System.ComponentModel.ISupportInitialize).EndInit

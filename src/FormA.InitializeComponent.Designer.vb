@@ -957,11 +957,11 @@ Partial Friend Class FormA
 		Me.Label13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.Label13.Cursor = System.Windows.Forms.Cursors.Default
 		Me.Label13.ForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-		Me.InitializeComponentPart2()
-		Me.InitializeComponentPart3()
-		Me.InitializeComponentPart4()
-		Me.InitializeComponentPart5()
-		Me.InitializeComponentPart6()
+		Me.InitializeLabelsAndJokers()
+		Me.InitializeRackAndLetters()
+		Me.InitializeSquaresAndMenu()
+		Me.InitializeGridLinesAndForm()
+		Me.EndInitializeComponent()
 	End Sub
 #End Region
 End Class

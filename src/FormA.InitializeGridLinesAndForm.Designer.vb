@@ -4,7 +4,7 @@ Partial Class FormA
 	'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
 	'Elle configure le menu ?, la grille, le panneau Panel1 et ce qu'il contient, puis la feuille.
 	<System.Diagnostics.DebuggerStepThrough()> _
-	Private Sub InitializeComponentPart5()
+	Private Sub InitializeGridLinesAndForm()
 		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormA))
 		Me.contact.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
 		Me.contact.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None

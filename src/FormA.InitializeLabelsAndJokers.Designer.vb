@@ -5,7 +5,7 @@ Partial Class FormA
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
     'Ne la modifiez pas à l'aide de l'éditeur de code.
 	<System.Diagnostics.DebuggerStepThrough()> _
-	Private Sub InitializeComponentPart2()
+	Private Sub InitializeLabelsAndJokers()
 		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormA))
 		Me.Label13.Location = New System.Drawing.Point(-243, 460)
 		Me.Label13.Name = "Label13"

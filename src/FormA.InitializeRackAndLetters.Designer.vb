@@ -1,7 +1,7 @@
 Partial Friend Class FormA
 	Inherits System.Windows.Forms.Form
 #Region " Windows Form Designer generated code "
-	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeRackAndLetters()
 		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormA))
 		Me._Rack_80.Name = "_Rack_80"
 		Me._Rack_80.Size = New System.Drawing.Size(42, 43)

@@ -2,7 +2,7 @@ Partial Class FormA
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeSquaresAndMenu()
         Dim resources As ComponentModel.ComponentResourceManager = New ComponentModel.ComponentResourceManager(GetType(FormA))
         Me._Image6_90.Location = New System.Drawing.Point(1055, 143)
         Me._Image6_90.Name = "_Image6_90"

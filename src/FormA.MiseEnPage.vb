@@ -6,9 +6,6 @@ Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class FormA
     Inherits System.Windows.Forms.Form
 #Enable Warning BC42105, BC42106 ' Les fonctions ne renvoient pas toutes un chemin de code
-#Enable Warning BC42105, BC42106 ' Les fonctions ne renvoient pas toutes un chemin de code
-#Enable Warning BC42105, BC42106 ' Les fonctions ne renvoient pas toutes un chemin de code
-#Enable Warning BC42105, BC42106 ' Les fonctions ne renvoient pas toutes un chemin de code
     '--------------------------
     Public Sub InitResol_1440_par_900()
         '-----------------------
