@@ -20,16 +20,15 @@ Friend Class ClsDictionnaire
 	'--------------------------------------------------------------------------
 	Function InitDictionnaire(ByRef StrNom As String) As Boolean
 		
-		Dim IntLngMot_Renamed As Integer
-		Dim I_Renamed As Integer
-		Dim StrMot_Renamed As String
+		Dim IntPremiereLettre As Integer
+		Dim I As Integer
+		Dim StrMot As String
 		
         LONGUEURMAXIMOT = 9
 
 		System.Windows.Forms.Application.DoEvents()
 		
 		Dim TabDico() As Byte
-		Dim TmpDico As String
 		Select Case StrNom
 			Case "ODS"
 				MAXNOEUD = 288671
@@ -51,10 +50,9 @@ Friend Class ClsDictionnaire
         POINTSDELETTRE = {1, 2, 2, 2, 1, 2, 2, 2, 1, 10, 10, 2, 2, 2, 1, 2, 10, 2, 1, 2, 1, 2, 10, 10, 10, 10}
 	
 		
-		TmpDico = System.Text.Encoding.ASCII.GetString(TabDico)
 		' Words must be uppercase A to Z with at least two letters. Splitting on CR alone leaves
 		' one leading character on every later line, which is removed below.
-		Dictionnaire = TmpDico.Split(Chr(13))
+		Dictionnaire = System.Text.Encoding.ASCII.GetString(TabDico).Split(Chr(13))
 		
 		'Passage de l'ensemble à une représentation arborescente
 		PtrArbre = 27 'Première libre
@@ -62,29 +60,29 @@ Friend Class ClsDictionnaire
         System.Windows.Forms.Application.DoEvents()
 		
 		'Initialisation des arbres
-		For I_Renamed = 0 To MaxNoeud
-			Noeud(I_Renamed).Initialize()
+		For I = 0 To MaxNoeud
+			Noeud(I).Initialize()
 		Next 
 		'Initialisation de l'ABR
-		For I_Renamed = 1 To 26
-			Noeud(0).TabFils(I_Renamed) = I_Renamed
+		For I = 1 To 26
+			Noeud(0).TabFils(I) = I
 		Next 
 		
 		'Ajoute l'ensemble des mots
 		
 		'Ajouter le premier mot
-		StrMot_Renamed = Dictionnaire(0)
-		IntLngMot_Renamed = Asc(Left(StrMot_Renamed, 1)) - 64
-		AjouteArbre(IntLngMot_Renamed, Right(StrMot_Renamed, StrMot_Renamed.Length - 1))
+		StrMot = Dictionnaire(0)
+		IntPremiereLettre = Asc(Left(StrMot, 1)) - 64
+		AjouteArbre(IntPremiereLettre, Right(StrMot, StrMot.Length - 1))
 		
 		'Continuer avec les autres
-		For I_Renamed = 1 To UBound(Dictionnaire) - 1
-			Dictionnaire(I_Renamed) = Right(Dictionnaire(I_Renamed), Dictionnaire(I_Renamed).Length - 1)
+		For I = 1 To UBound(Dictionnaire) - 1
+			Dictionnaire(I) = Right(Dictionnaire(I), Dictionnaire(I).Length - 1)
 			'Récupère le mot du tableau Dictionnaire
-			StrMot_Renamed = Dictionnaire(I_Renamed)
+			StrMot = Dictionnaire(I)
 			'Ajoute le mot au dictionnaire
-			IntLngMot_Renamed = Asc(Left(StrMot_Renamed, 1)) - 64
-			AjouteArbre(IntLngMot_Renamed, Right(StrMot_Renamed, StrMot_Renamed.Length - 1))
+			IntPremiereLettre = Asc(Left(StrMot, 1)) - 64
+			AjouteArbre(IntPremiereLettre, Right(StrMot, StrMot.Length - 1))
 		Next 
 		System.Windows.Forms.Application.DoEvents()
 		InitDictionnaire = True
@@ -98,32 +96,32 @@ Friend Class ClsDictionnaire
 	''' For CHAT, this starts at node 3 with HAT, adds children H and A, and sets MotExite for T on
 	''' A's node. The remainder passed in must not be empty.
 	''' </summary>
-	Private Sub AjouteArbre(ByRef LngPtr_Renamed As Integer, ByRef LettresRestantes As String)
+	Private Sub AjouteArbre(ByRef LngPere As Integer, ByRef LettresRestantes As String)
 		
 		'Traitement récursif d'ajout dans l'arbre
 		'Si le mot finit alors on marque la lettre comme étant la dernière
 		'à l'aide du tableau boolean en cours
 		
-		Dim LngFils_Renamed As Integer
-		Dim IntIdxLettre_Renamed As Short
+		Dim LngFils As Integer
+		Dim IntIdxLettre As Short
 		
 		'Première lettre
-		IntIdxLettre_Renamed = Asc(Left(LettresRestantes, 1)) - 64
+		IntIdxLettre = Asc(Left(LettresRestantes, 1)) - 64
 		'Récupérer le fils correspondant à la lettre
-		LngFils_Renamed = Noeud(LngPtr_Renamed).TabFils(IntIdxLettre_Renamed)
+		LngFils = Noeud(LngPere).TabFils(IntIdxLettre)
 		'Si le fils n'existe pas alors on le cree
-		If LngFils_Renamed = 0 Then
+		If LngFils = 0 Then
 			'En creer un prochain
 			PtrArbre = PtrArbre + 1
-			LngFils_Renamed = PtrArbre
+			LngFils = PtrArbre
 		End If
-		Noeud(LngPtr_Renamed).TabFils(IntIdxLettre_Renamed) = LngFils_Renamed
+		Noeud(LngPere).TabFils(IntIdxLettre) = LngFils
 		
 		LettresRestantes = Right(LettresRestantes, LettresRestantes.Length - 1)
 		If LettresRestantes <> "" Then
-			AjouteArbre(LngFils_Renamed, LettresRestantes)
+			AjouteArbre(LngFils, LettresRestantes)
 		Else 'Fin du mot
-			Noeud(LngPtr_Renamed).MotExite(IntIdxLettre_Renamed) = True
+			Noeud(LngPere).MotExite(IntIdxLettre) = True
 		End If
 		
 	End Sub

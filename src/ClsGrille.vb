@@ -75,9 +75,9 @@ Partial Friend Class ClsGrille
     ''' ComptePointsMotHorizontalP: 1 to 3 letter bonuses, 4 to 6 word bonuses, 0 none. Layout 10
     ''' has no bonus squares.
     ''' </summary>
-    Private Sub Class_Initialize_Renamed()
+    Private Sub ChargerGrillePoints()
         Dim i As Short, j As Short
-        Dim str As String, InitGrille(15) As String
+        Dim InitGrille(15) As String
         Select Case FormA.TYPEDEPLATEAU
             Case 0
                 InitGrille(1) = "600010060010006"
@@ -259,9 +259,8 @@ Partial Friend Class ClsGrille
 
         For j = 0 To 14
             For i = 0 To 14
-                str = InitGrille(j + 1)
                 ' GrillePoints(i, j) is column i, row j, the same order as Grille.
-                GrillePoints(i, j) = Mid(str, i + 1, 1)
+                GrillePoints(i, j) = Mid(InitGrille(j + 1), i + 1, 1)
             Next
         Next
         mOrientation = "H"
@@ -269,7 +268,7 @@ Partial Friend Class ClsGrille
     End Sub
 
     Public Sub New()
-        Class_Initialize_Renamed()
+        ChargerGrillePoints()
     End Sub
 
 
@@ -334,7 +333,7 @@ Partial Friend Class ClsGrille
     ''' characters and words running past the edge are rejected before any square changes.
     ''' </summary>
     Public Function PlacerMot(ByRef ms As ClsMotScrabble) As Boolean
-        Dim i As Short, j As Short, ne As Short, col As Short, ind As Short
+        Dim i As Short, j As Short, ne As Short, lig As Short, col As Short
         Dim IntOrientation As Short
         Dim stmp As String
         Dim Mot As String
@@ -348,52 +347,52 @@ Partial Friend Class ClsGrille
         If StrPos.Length > 3 Then Return PlacerMot
         If Asc(Left(StrPos, 1)) >= 65 And Asc(Left(StrPos, 1)) <= 79 Then
             IntOrientation = 1
-            col = Asc(Left(StrPos, 1)) - 65
+            lig = Asc(Left(StrPos, 1)) - 65
             StrPos = Right(StrPos, StrPos.Length - 1)
             If Val(StrPos) < 1 Or Val(StrPos) > 15 Then
                 Exit Function
             Else
-                ind = CShort(Val(StrPos) - 1)
+                col = CShort(Val(StrPos) - 1)
             End If
         Else
             IntOrientation = 2
             If Asc(Right(StrPos, 1)) < 65 Or Asc(Right(StrPos, 1)) > 79 Then
                 Exit Function
             Else
-                col = Asc(Right(StrPos, 1)) - 65
+                lig = Asc(Right(StrPos, 1)) - 65
             End If
             StrPos = Left(StrPos, StrPos.Length - 1)
             If Val(StrPos) < 1 Or Val(StrPos) > 15 Then
                 Exit Function
             Else
-                ind = CShort(Val(StrPos) - 1)
+                col = CShort(Val(StrPos) - 1)
             End If
         End If
 
         If IntOrientation = 1 Then
-            ' Example: starting at column 11 (ind 10), a five-letter word ends exactly at column
+            ' Example: starting at column 11 (col 10), a five-letter word ends exactly at column
             ' 15, and a six-letter word is refused.
-            If ind + Mot.Length > 15 Then
-                Exit Function
-            Else
-                For i = 1 To CShort(Mot.Length)
-                    If Mid(Mot, i, 1) = "-" Then
-                        Grille(ind + i - 1, col) = ""
-                    Else
-                        Grille(ind + i - 1, col) = Mid(Mot, i, 1)
-                    End If
-                Next
-            End If
-
-        Else
             If col + Mot.Length > 15 Then
                 Exit Function
             Else
                 For i = 1 To CShort(Mot.Length)
                     If Mid(Mot, i, 1) = "-" Then
-                        Grille(ind, col + i - 1) = ""
+                        Grille(col + i - 1, lig) = ""
                     Else
-                        Grille(ind, col + i - 1) = Mid(Mot, i, 1)
+                        Grille(col + i - 1, lig) = Mid(Mot, i, 1)
+                    End If
+                Next
+            End If
+
+        Else
+            If lig + Mot.Length > 15 Then
+                Exit Function
+            Else
+                For i = 1 To CShort(Mot.Length)
+                    If Mid(Mot, i, 1) = "-" Then
+                        Grille(col, lig + i - 1) = ""
+                    Else
+                        Grille(col, lig + i - 1) = Mid(Mot, i, 1)
                     End If
                 Next
             End If
@@ -504,7 +503,7 @@ Partial Friend Class ClsGrille
     ''' </summary>
     Public Function ComptePointsMotHorizontal(ByRef StrMot As String, ByRef StrPosition As String, ByRef IntOrientation As Short) As ClsMotScrabble
         Dim ComptePoint As Short, ComptePointTemp As Short, r As Short
-        Dim str0 As String, str1 As String, str2 As String
+        Dim str0 As String, StrMotSansJock As String, strAjouteJoker As String
         ' vérifie si un jocker (espace) est dans le Mot (sinon 0), et si oui à quelle position
         ' Si un espace est dans le mot on teste en remplacant par un car. seul... (OU une 2 lettres, avec les 2 lettres chainées... ?
         Dim posjock As Short
@@ -533,17 +532,17 @@ Partial Friend Class ClsGrille
 
         ' For "chat (t)", posjock is 5. Skipping the space and "(" leaves "t)", and cutting the
         ' ")" leaves "t".
-        str1 = Left$(StrMot, posjock - 1)
-        str2 = Right$(StrMot, StrMot.Length - posjock - 1)
-        str2 = Left$(str2, str2.Length - 1) 'coupe le parenthèse droite
+        StrMotSansJock = Left$(StrMot, posjock - 1)
+        strAjouteJoker = Right$(StrMot, StrMot.Length - posjock - 1)
+        strAjouteJoker = Left$(strAjouteJoker, strAjouteJoker.Length - 1) 'coupe le parenthèse droite
 
         ' With one joker, each matching letter of the word is tried in turn as the blank.
         ' Uppercasing it makes PointLettres score it 0.
-        If str2.Length = 1 Then
-            For posjock = 1 To Len(str1)
-                str0 = str1
-                strTemp = Left$(str2, 1) ' Il s'agit du jocker...
-                If Mid(str1, posjock, 1) = strTemp Then
+        If strAjouteJoker.Length = 1 Then
+            For posjock = 1 To Len(StrMotSansJock)
+                str0 = StrMotSansJock
+                strTemp = Left$(strAjouteJoker, 1) ' Il s'agit du jocker...
+                If Mid(StrMotSansJock, posjock, 1) = strTemp Then
                     ' A blank can only stand for a tile being laid, so the square under that
                     ' letter must be empty on the board.
                     If Me.Cell(GetColonne(StrPosition) + posjock - 1, GetLigne(StrPosition)) = "" Then
@@ -567,14 +566,14 @@ Partial Friend Class ClsGrille
             ' With two jokers, the first and last letters in the parentheses are tried over all
             ' pairs of positions. Once the first letter is uppercased it cannot match again, so
             ' two identical joker letters always land on different squares.
-            strJock1 = Left$(str2, 1)
-            strJock2 = Right$(str2, 1)
-            For posjock = 1 To str1.Length ' Debut du mot avant un jocker
-                str0 = str1
-                If Mid(str1, posjock, 1) = strJock1 Then
+            strJock1 = Left$(strAjouteJoker, 1)
+            strJock2 = Right$(strAjouteJoker, 1)
+            For posjock = 1 To StrMotSansJock.Length ' Debut du mot avant un jocker
+                str0 = StrMotSansJock
+                If Mid(StrMotSansJock, posjock, 1) = strJock1 Then
                     If Me.Cell(GetColonne(StrPosition) + posjock - 1, GetLigne(StrPosition)) = "" Then
                         Mid(str0, posjock) = UCase(strJock1)
-                        For r = 1 To str1.Length ' La deuxième lettre du jocker
+                        For r = 1 To StrMotSansJock.Length ' La deuxième lettre du jocker
                             WorkMot = str0
                             If Mid(str0, r, 1) = strJock2 Then
                                 ' il y a une lettre
@@ -621,7 +620,7 @@ Partial Friend Class ClsGrille
         Dim str As String
         Dim str1 As String
         Dim tourtemp(14, 14) As String
-        Dim m As Short, k As Short, cp As Short, cpd As Short, mult As Short, r As Short, x As Short, xmin As Short, xmax As Short
+        Dim m As Short, k As Short, cp As Short, cpd As Short, mult As Short, r As Short, x As Short, ligMin As Short, ligMax As Short
         Dim cpMot As Short
         ' Working on tourtemp leaves Grille untouched, and comparing the two later tells which
         ' squares hold new tiles.
@@ -690,7 +689,7 @@ Partial Friend Class ClsGrille
         ' Word multipliers apply after all letters of the main word are summed.
         cpd = cpd * mult 'Points de la liaison
         'Maintenant incrémente les points sur la Hauteur !! (AIE)
-        ' qui va de xmin à xmax (longueur MOT !!)
+        ' qui va de ligMin à ligMax (longueur MOT !!)
         For x = i To 14
 
             ' Only squares changed by this move start a cross word, and tiles equal to "?" get
@@ -699,39 +698,39 @@ Partial Friend Class ClsGrille
 
                 mult = 1
                 cpMot = 0
-                ' xmin and xmax grow up and down from the new tile while the column stays filled,
+                ' ligMin and ligMax grow up and down from the new tile while the column stays filled,
                 ' which gives the vertical word through it.
-                xmin = lig
+                ligMin = lig
                 If lig > 0 Then
                     For r = lig To 1 Step -1
                         str = tourtemp(x, r - 1)
                         If str = "" Then
                             Exit For
                         Else
-                            xmin = r - 1 'MOT !
+                            ligMin = r - 1 'MOT !
                             Continue For
                         End If
                     Next
                 End If
-                ' Xmin est le début du mot (cpd)
+                ' ligMin est le début du mot (cpd)
 
-                xmax = lig
+                ligMax = lig
                 If lig < 14 Then
                     For r = lig To 13
                         str = tourtemp(x, r + 1)
                         If str = "" Then
                             Exit For
                         Else
-                            xmax = r + 1
+                            ligMax = r + 1
                             Continue For
                         End If
                     Next
                 End If
-                ' Xmax est la fin du mot (cpd)
+                ' ligMax est la fin du mot (cpd)
 
-                If xmax - xmin >= 1 Then
+                If ligMax - ligMin >= 1 Then
                     'on occupe 2 cases
-                    For m = xmin To xmax
+                    For m = ligMin To ligMax
                         ' Reached only when the vertical word is at least two squares long; a lone
                         ' tile adds nothing here.
                         str = tourtemp(x, m)
@@ -806,7 +805,7 @@ Partial Friend Class ClsGrille
         If Asc(StrCar) < 97 Then
             PointLettres = 0
         Else
-            PointLettres = CShort(ModMain.POINTSDELETTRE(Asc(StrCar) - 97))
+            PointLettres = ModMain.POINTSDELETTRE(Asc(StrCar) - 97)
         End If
 
     End Function
@@ -1019,19 +1018,19 @@ Partial Friend Class ClsGrille
         Else
 
             '------------Autres mots ----------
-            Dim Str As String
+            Dim StrPosition As String
             ' The call with True only rewinds the cursor; the first real square comes from the
             ' next call.
-            Str = ChercheLettre(True)
+            StrPosition = ChercheLettre(True)
             While True
-                Str = ChercheLettre()
-                If Str = "" Then Exit While
+                StrPosition = ChercheLettre()
+                If StrPosition = "" Then Exit While
 
                 ' Each zone search is skipped once Abort has been set, and the scan stops at the
                 ' end of that square.
-                If Not mAbort Then Call ComputeZoneHaut(Str, Lettres, 0)
-                If Not mAbort Then Call ComputeZoneCentrale(Str, Lettres, 0)
-                If Not mAbort Then Call ComputeZoneBas(Str, Lettres, 0)
+                If Not mAbort Then Call ComputeZoneHaut(StrPosition, Lettres, 0)
+                If Not mAbort Then Call ComputeZoneCentrale(StrPosition, Lettres, 0)
+                If Not mAbort Then Call ComputeZoneBas(StrPosition, Lettres, 0)
                 If mAbort = True Then Exit While
 
             End While
@@ -1043,14 +1042,14 @@ Partial Friend Class ClsGrille
             Call SwapGrille()
             ' This pass runs on the transposed grid. The SwapGrille after it runs even after an
             ' abort, so the board is always left as it was.
-            Str = ChercheLettre(True)
+            StrPosition = ChercheLettre(True)
             While True
-                Str = ChercheLettre()
-                If Str = "" Then Exit While
+                StrPosition = ChercheLettre()
+                If StrPosition = "" Then Exit While
 
-                If Not mAbort Then Call ComputeZoneHaut(Str, Lettres, 1)
-                If Not mAbort Then Call ComputeZoneCentrale(Str, Lettres, 1)
-                If Not mAbort Then Call ComputeZoneBas(Str, Lettres, 1)
+                If Not mAbort Then Call ComputeZoneHaut(StrPosition, Lettres, 1)
+                If Not mAbort Then Call ComputeZoneCentrale(StrPosition, Lettres, 1)
+                If Not mAbort Then Call ComputeZoneBas(StrPosition, Lettres, 1)
                 If mAbort = True Then Exit While
 
             End While

@@ -73,9 +73,8 @@ Friend Class ClsMots
   End Function
   Public Function AnaGramme(ByRef StrMot As String, Optional ByRef MotComplet As String = "", Optional ByRef PtrArbre As Integer = 0) As Integer
     Dim Ir As Integer
-    Dim Lng As Integer
+    Dim NbJokers As Integer
     Dim IntJoker As Short
-    Dim StrDejaSorti As String
     Dim IntIdx As Integer
 
     ReDim TabResultat(0)
@@ -89,16 +88,15 @@ Friend Class ClsMots
       IntJoker = InStr(StrMot, "?")
       If IntJoker Then
         StrMot = Left(StrMot, IntJoker - 1) & Right(StrMot, Len(StrMot) - IntJoker)
-        Lng = Lng + 1
+        NbJokers = NbJokers + 1
       Else
         Exit Do
       End If
     Loop
-    StrMot = StrMot & New String("?"c, Lng)
+    StrMot = StrMot & New String("?"c, NbJokers)
 
 
-    StrDejaSorti = ""
-    AnaGrammeP(UCase(StrMot), StrDejaSorti)
+    AnaGrammeP(UCase(StrMot))
     ' Results start at index 1 and the first empty slot marks the end, so after the trim UBound
     ' equals the count returned. At most MAXMOTS results fit.
     Ir = UBound(TabResultat)
@@ -177,9 +175,8 @@ Friend Class ClsMots
   ''' </summary>
   Public Function AnaGrammSelonMasque(ByRef StrMasque As String, ByRef StrMot As String, ByRef IntLgMini As Short) As Integer
     Dim Ir As Integer
-    Dim Lng As Integer
+    Dim NbJokers As Integer
     Dim IntJoker As Short
-    Dim StrDejaSorti As String
     Dim IntIdx As Integer
 
     ReDim TabResultat(0)
@@ -191,16 +188,15 @@ Friend Class ClsMots
       IntJoker = InStr(StrMot, "?")
       If IntJoker Then
         StrMot = Left(StrMot, IntJoker - 1) & Right(StrMot, Len(StrMot) - IntJoker)
-        Lng = Lng + 1
+        NbJokers = NbJokers + 1
       Else
         Exit Do
       End If
     Loop
-    StrMot = StrMot & New String("?"c, Lng)
+    StrMot = StrMot & New String("?"c, NbJokers)
 
 
-    StrDejaSorti = ""
-    AnaGrammSelonMasqueP(UCase(StrMasque), UCase(StrMot), IntLgMini, StrDejaSorti)
+    AnaGrammSelonMasqueP(UCase(StrMasque), UCase(StrMot), IntLgMini)
     Ir = UBound(TabResultat)
     For IntIdx = 1 To Ir
       If TabResultat(IntIdx) = "" Then
@@ -215,7 +211,7 @@ Friend Class ClsMots
     Dim Ti As String
     Dim ChrI As String
     Dim Tr As Short
-    Dim ChrMot As String
+    Dim FinMasque As String
     Dim StrDejaSorti As String = ""
 
     For IntIdx As Short = 1 To Len(StrMot)
@@ -372,11 +368,11 @@ Friend Class ClsMots
       ' if MotComplet plus that tail exists in the dictionary.
       If StrMot = "" Then
         If Len(MotComplet) < Len(StrMasque) Then
-          ChrMot = Right(StrMasque, Len(StrMasque) - Len(MotComplet))
-          If InStr(ChrMot, "*") = 0 Then
-            If IsMotexiste(MotComplet & ChrMot) = True Then
-              If Len(MotComplet & ChrMot) >= IntLgMini Then
-                AjouteListe(MotComplet & ChrMot, StrJocker)
+          FinMasque = Right(StrMasque, Len(StrMasque) - Len(MotComplet))
+          If InStr(FinMasque, "*") = 0 Then
+            If IsMotexiste(MotComplet & FinMasque) = True Then
+              If Len(MotComplet & FinMasque) >= IntLgMini Then
+                AjouteListe(MotComplet & FinMasque, StrJocker)
               End If
             End If
           End If
@@ -435,14 +431,14 @@ Friend Class ClsMots
       Next
     Next
   End Sub
-  Private Sub Class_Initialize_Renamed()
+  Private Sub CreerPile()
     p = New ClsPile
     ' Room for 50 tree nodes, in slots 1 to 50.
     p.InitPile(50)
   End Sub
   Public Sub New()
     MyBase.New()
-    Class_Initialize_Renamed()
+    CreerPile()
   End Sub
 
   Public WriteOnly Property Dictionnaire As ClsDictionnaire
