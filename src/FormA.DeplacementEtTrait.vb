@@ -76,73 +76,73 @@ Partial Friend Class FormA
 		
 	End Function
 	''' <summary>
-	''' Handles a tile dropped at (XXX, YYY). A drop on a free cell of the 15×15 grid places it
+	''' Handles a tile dropped at (XDEPOT, YDEPOT). A drop on a free cell of the 15×15 grid places it
 	''' there. A drop left of the grid returns it to the first free slot of the current rack. Any
 	''' other drop, or a drop on an occupied cell, leaves the tile where it is, but DRAGENCOURS is
 	''' still reset.
 	''' </summary>
-	Sub deplacement(ByRef XXX As Short, ByRef YYY As Short)
-		Dim ED As Short
+	Sub deplacement(ByRef XDEPOT As Short, ByRef YDEPOT As Short)
+		Dim INDEXJETON As Short
 		Dim NUJETON As Short
-		Dim NUPL1 As Short
-		Dim NUPL2 As Short
+		Dim COLONNEDEP As Short
+		Dim LIGNEDEP As Short
 		Dim NUMPLACEDEP As Short
 		Dim NUMPLACEARR As Short
-		Dim N_PL_N_CO As Short
+		Dim LIGNEARR As Short
         '************************************
-        Dim XXXXX As Short
+        Dim COLONNEARR As Short
         '***************************************
 		
-		ED = CURINDEX
+		INDEXJETON = CURINDEX
 		
         '************************************
-        XXXXX = Int((XXX - (XMINGRILLE + 2)) / LARGEURJETON) + 1 'NUMERO COLONNE
+        COLONNEARR = Int((XDEPOT - (XMINGRILLE + 2)) / LARGEURJETON) + 1 'NUMERO COLONNE
 		'***************************************
-		N_PL_N_CO = Int((YYY - (YMINGRILLE + 28)) / HAUTEURJETON) + 1 'NUMERO LIGNE (EN PRENANT MINGRILLEY)
+		LIGNEARR = Int((YDEPOT - (YMINGRILLE + 28)) / HAUTEURJETON) + 1 'NUMERO LIGNE (EN PRENANT MINGRILLEY)
         ' Unlike the drop cell, the start cell uses no +2/+28 offsets. XORIGINE/YORIGINE are a
         ' tile's top-left corner, and this exactly inverts the placement formula used below.
-        NUPL1 = Int((XORIGINE - XMINGRILLE) / LARGEURJETON) + 1 'NUMERO COLONNE DU JETON DEPLACE avant MOVE (AVEC JETON QUI SERT D'ORIGINE)
-		NUPL2 = Int((YORIGINE - YMINGRILLE) / HAUTEURJETON) + 1 'NUMERO LIGNE DU JETON DEPLACE avant MOVE
+        COLONNEDEP = Int((XORIGINE - XMINGRILLE) / LARGEURJETON) + 1 'NUMERO COLONNE DU JETON DEPLACE avant MOVE (AVEC JETON QUI SERT D'ORIGINE)
+		LIGNEDEP = Int((YORIGINE - YMINGRILLE) / HAUTEURJETON) + 1 'NUMERO LIGNE DU JETON DEPLACE avant MOVE
         'NUMPLACE pour deplacement du rack
         NUMPLACEDEP = (XORIGINE - GAUCHEDURACK) / (LARGEURJETON - 1)
-		If XXXXX > 0 And XXXXX < 16 And N_PL_N_CO > 0 And N_PL_N_CO < 16 Then
+		If COLONNEARR > 0 And COLONNEARR < 16 And LIGNEARR > 0 And LIGNEARR < 16 Then
 			' The target must be empty in both B and BCOURANT. Otherwise the drop is ignored.
-			If B(XXXXX, N_PL_N_CO) = "" And BCOURANT(XXXXX, N_PL_N_CO) = "" Then
+			If B(COLONNEARR, LIGNEARR) = "" And BCOURANT(COLONNEARR, LIGNEARR) = "" Then
 				'Controle s'il n'y a pas deja une lettre
 				'Avant le deplacement
-				Rack(ED).Visible = False
-				Rack(ED).Left = XMINGRILLE + (XXXXX - 1) * LARGEURJETON
-                Rack(ED).Top = YMINGRILLE + (N_PL_N_CO - 1) * HAUTEURJETON
-				Rack(ED).Visible = True
+				Rack(INDEXJETON).Visible = False
+				Rack(INDEXJETON).Left = XMINGRILLE + (COLONNEARR - 1) * LARGEURJETON
+                Rack(INDEXJETON).Top = YMINGRILLE + (LIGNEARR - 1) * HAUTEURJETON
+				Rack(INDEXJETON).Visible = True
                 JouerSons("deplacement")
                 ' The new cell is written before the start cell is cleared. The out-of-range guard
                 ' skips the clear when the tile started on the rack.
-                BCOURANT(XXXXX, N_PL_N_CO) = Rack(ED).Tag
+                BCOURANT(COLONNEARR, LIGNEARR) = Rack(INDEXJETON).Tag
                 ' Only values below 7 are rack slots. A start further right gives 7 or more and
                 ' leaves PLACE untouched.
                 If NUMPLACEDEP < 7 Then PLACE(NUMPLACEDEP, NUMRACK) = 0
-                If NUPL1 > 0 And NUPL1 < 16 And NUPL2 > 0 And NUPL2 < 16 _
-                Then BCOURANT(NUPL1, NUPL2) = "" 'on supprime la lettre du courant (le cas ou on deplace une lettre courante pendant que l'on compose
+                If COLONNEDEP > 0 And COLONNEDEP < 16 And LIGNEDEP > 0 And LIGNEDEP < 16 _
+                Then BCOURANT(COLONNEDEP, LIGNEDEP) = "" 'on supprime la lettre du courant (le cas ou on deplace une lettre courante pendant que l'on compose
                 '------------------------------------------------------------------------------
             End If
-        ElseIf XXXXX <= 0 Then
+        ElseIf COLONNEARR <= 0 Then
             ' Takes the leftmost slot with PLACE = 0. If all seven are taken, the tile is not
             ' moved.
             For NUJETON = 0 To 6
                 If PLACE(NUJETON, NUMRACK) = 0 Then
-                    Rack(ED).Left = GAUCHEDURACK + NUJETON * (LARGEURJETON - 1)
-                    Rack(ED).Top = HAUTDURACK
+                    Rack(INDEXJETON).Left = GAUCHEDURACK + NUJETON * (LARGEURJETON - 1)
+                    Rack(INDEXJETON).Top = HAUTDURACK
                     JouerSons("deplacement")
-                    If NUPL1 > 0 And NUPL1 < 16 And NUPL2 > 0 And NUPL2 < 16 Then BCOURANT(NUPL1, NUPL2) = ""
+                    If COLONNEDEP > 0 And COLONNEDEP < 16 And LIGNEDEP > 0 And LIGNEDEP < 16 Then BCOURANT(COLONNEDEP, LIGNEDEP) = ""
                     ' Read back from Left, so this always equals NUJETON.
-                    NUMPLACEARR = (Rack(ED).Left - GAUCHEDURACK) / (LARGEURJETON - 1)
+                    NUMPLACEARR = (Rack(INDEXJETON).Left - GAUCHEDURACK) / (LARGEURJETON - 1)
                     PLACE(NUMPLACEARR, NUMRACK) = 1
                     If NUMPLACEDEP < 7 Then PLACE(NUMPLACEDEP, NUMRACK) = 0
                     Exit For
                 End If
             Next NUJETON
         End If
-        Rack(ED).Refresh()
+        Rack(INDEXJETON).Refresh()
         DRAGENCOURS = False
     End Sub
     ''' <summary>

@@ -28,43 +28,43 @@ Partial Friend Class FormA
     ''' Shows the turn summary from row N - 1, the move just finished, for both players.
     ''' </summary>
     Public Sub BilanCoup()
-        Dim b(), c() As String
+        Dim motJoue(), motAffiche() As String
         Dim i, count As Short
-        Dim r, p, d, mots, ligne, colonne, direction, dir As String
-        ReDim b(2)
-        ReDim c(2)
-        ' Index 0 of b and c is never used; entries 1 and 2 follow the player number.
+        Dim lettre, bilanJ1, bilanJ2, mots, colonne, ligne, direction, dir As String
+        ReDim motJoue(2)
+        ReDim motAffiche(2)
+        ' Index 0 of motJoue and motAffiche is never used; entries 1 and 2 follow the player number.
         For i = 1 To 2
-            b(i) = HISTORIQUE(3, N - 1, i)
+            motJoue(i) = HISTORIQUE(3, N - 1, i)
             If HISTORIQUE(4, N - 1, i) <> "" Then
                 count = 0
-                For k As Short = 1 To Len(b(i))
-                    r = Mid(b(i), k, 1)
+                For k As Short = 1 To Len(motJoue(i))
+                    lettre = Mid(motJoue(i), k, 1)
                     ' In field 3 a blank is stored as "?". The first two are replaced by the
                     ' letters in fields 4 and 5, in lower case so they stand out as blanks.
-                    If r = "?" Then
+                    If lettre = "?" Then
                         count += 1
-                        If count = 1 Then r = LCase(HISTORIQUE(4, N - 1, i))
-                        If count = 2 Then r = LCase(HISTORIQUE(5, N - 1, i))
+                        If count = 1 Then lettre = LCase(HISTORIQUE(4, N - 1, i))
+                        If count = 2 Then lettre = LCase(HISTORIQUE(5, N - 1, i))
                     End If
-                    c(i) += r
+                    motAffiche(i) += lettre
                 Next
             Else
-                c(i) = b(i)
+                motAffiche(i) = motJoue(i)
             End If
         Next
         If SCORE(N - 1, 1) > 0 Then
             ' The sound plays once for each player who scored, so twice when both did.
             JouerSons("JoueurJoue")
-            p = JOUEUR1 & " marque " & SCORE(N - 1, 1) & " points avec " & c(1)
+            bilanJ1 = JOUEUR1 & " marque " & SCORE(N - 1, 1) & " points avec " & motAffiche(1)
         Else
-            p = JOUEUR1 & " passe son tour"
+            bilanJ1 = JOUEUR1 & " passe son tour"
         End If
         If SCORE(N - 1, 2) > 0 Then
             JouerSons("JoueurJoue")
-            d = JOUEUR2 & " marque " & SCORE(N - 1, 2) & " points avec " & c(2)
+            bilanJ2 = JOUEUR2 & " marque " & SCORE(N - 1, 2) & " points avec " & motAffiche(2)
         Else
-            d = JOUEUR2 & " passe son tour"
+            bilanJ2 = JOUEUR2 & " passe son tour"
         End If
         mots = ""
         If (SCORE(N - 1, 2) > 0 Or SCORE(N - 1, 1) > 0) Then
@@ -72,51 +72,51 @@ Partial Friend Class FormA
             ' player 2's word is shown.
             If SCORE(N - 1, 1) > SCORE(N - 1, 2) Then i = 1 Else i = 2
             ' Field 2 is laid out as direction, then two digits, then two digits. For example
-            ' "H0712" gives row "07" and column Chr(12 + 64) = "L".
-            ligne = Mid(HISTORIQUE(2, N - 1, i), 2, 2)
-            colonne = Chr(Val(Mid(HISTORIQUE(2, N - 1, i), 4, 2) + 64))
+            ' "H0712" gives column "07" and row Chr(12 + 64) = "L".
+            colonne = Mid(HISTORIQUE(2, N - 1, i), 2, 2)
+            ligne = Chr(Val(Mid(HISTORIQUE(2, N - 1, i), 4, 2) + 64))
             direction = Mid(HISTORIQUE(2, N - 1, i), 1, 1)
             If direction = "H" Then dir = "horizontalement" Else dir = "verticalement"
-            mots = sl & sl & "Mot retenu: " & c(i) & " " & dir & " en " & colonne & ligne
+            mots = sl & sl & "Mot retenu: " & motAffiche(i) & " " & dir & " en " & ligne & colonne
         End If
-        MyMsgbox3(p & sl & sl & d & mots, "Torbevel+")
+        MyMsgbox3(bilanJ1 & sl & sl & bilanJ2 & mots, "Torbevel+")
     End Sub
 
-    Public Function RJock(ByRef NumCoup As Short, ByRef j As Short) As String
-        Dim lettre, jeton As String
+    Public Function RJock(ByRef coup As Short, ByRef j As Short) As String
+        Dim lettre, mot As String
         Dim count As Short
         ' Same blank substitution as in BilanCoup. If field 4 is empty the word is returned
         ' unchanged, "?" included.
-        jeton = HISTORIQUE(3, NumCoup, j)
-        If HISTORIQUE(4, NumCoup, j) <> "" Then
+        mot = HISTORIQUE(3, coup, j)
+        If HISTORIQUE(4, coup, j) <> "" Then
             count = 0
-            For k As Short = 1 To Len(jeton)
-                lettre = Mid(jeton, k, 1)
+            For k As Short = 1 To Len(mot)
+                lettre = Mid(mot, k, 1)
                 If lettre = "?" Then
                     count += 1
-                    If count = 1 Then lettre = LCase(HISTORIQUE(4, NumCoup, j))
-                    If count = 2 Then lettre = LCase(HISTORIQUE(5, NumCoup, j))
+                    If count = 1 Then lettre = LCase(HISTORIQUE(4, coup, j))
+                    If count = 2 Then lettre = LCase(HISTORIQUE(5, coup, j))
                 End If
                 RJock += lettre
             Next
         Else
-            RJock = jeton
+            RJock = mot
         End If
     End Function
 
-    Public Function coord(ByRef NumCoup As Short, ByRef j As Short) As String
-        Dim lig, col, direction As String
+    Public Function coord(ByRef coup As Short, ByRef j As Short) As String
+        Dim col, lig, direction As String
         ' Any error, such as Chr on a bad value, is ignored, and whatever coord holds at that
         ' point is returned.
         On Error Resume Next
-        lig = Mid(HISTORIQUE(2, NumCoup, j), 2, 2)
-        col = Chr(Val(Mid(HISTORIQUE(2, NumCoup, j), 4, 2) + 64))
-        direction = Mid(HISTORIQUE(2, NumCoup, j), 1, 1)
+        col = Mid(HISTORIQUE(2, coup, j), 2, 2)
+        lig = Chr(Val(Mid(HISTORIQUE(2, coup, j), 4, 2) + 64))
+        direction = Mid(HISTORIQUE(2, coup, j), 1, 1)
         ' Drops the leading zero, so "07" becomes "7" while "12" stays "12".
-        If Val(lig) > 9 Then lig = Mid(lig, 1, 2) Else lig = Mid(lig, 2, 1)
-        ' A horizontal word is written column letter first ("L7"); a vertical one row first
+        If Val(col) > 9 Then col = Mid(col, 1, 2) Else col = Mid(col, 2, 1)
+        ' A horizontal word is written row letter first ("L7"); a vertical one column first
         ' ("7L").
-        If direction = "H" Then coord = Mid(col, 1, 1) & lig Else coord = lig & Mid(col, 1, 1)
+        If direction = "H" Then coord = Mid(lig, 1, 1) & col Else coord = col & Mid(lig, 1, 1)
     End Function
 
     Public Sub ConfigurerJeu()
@@ -359,11 +359,11 @@ suivant:    nombre += 1
     ''' joueur is a string used as an array index, so it must convert to 1 or 2.
     ''' </summary>
     Public Sub PoserCoupLePlusCher(ByRef joueur As String)
-        Dim i, j, k, R, compte, lig, col, R2 As Short
+        Dim i, j, k, R, compte, col, lig, R2 As Short
         compte = 0
         NBJETONSPOSES = 0
-        lig = Val(Mid(HISTORIQUE(2, N - 1, joueur), 2, 2))
-        col = Val(Mid(HISTORIQUE(2, N - 1, joueur), 4, 2))
+        col = Val(Mid(HISTORIQUE(2, N - 1, joueur), 2, 2))
+        lig = Val(Mid(HISTORIQUE(2, N - 1, joueur), 4, 2))
         Dim jeton As String
         Dim direction As String
         direction = Mid(HISTORIQUE(2, N - 1, joueur), 1, 1)
@@ -375,15 +375,15 @@ suivant:    nombre += 1
                     If Rack(i).Tag = jeton Then
                         ' Once a tile fills the square, other matching rack tiles are skipped. A
                         ' square already on the board uses no rack tile.
-                        If B(lig, col) = "" Then
+                        If B(col, lig) = "" Then
                             NBJETONSPOSES = NBJETONSPOSES + 1
                             ' Turns the tile's pixel position back into a rack slot, rounded to
                             ' the nearest slot, and frees that slot.
                             R = ToInt16((Rack(i).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
                             PLACE(R, NUMRACK) = 0
-                            Rack(i).Left = XMINGRILLE + (lig - 1) * LARGEURJETON
-                            Rack(i).Top = YMINGRILLE + (col - 1) * HAUTEURJETON
-                            V(lig, col) = ValeurLettre(jeton)
+                            Rack(i).Left = XMINGRILLE + (col - 1) * LARGEURJETON
+                            Rack(i).Top = YMINGRILLE + (lig - 1) * HAUTEURJETON
+                            V(col, lig) = ValeurLettre(jeton)
                             If jeton = "?" Then
                                 compte += 1
                                 If compte = 1 Then jeton = HISTORIQUE(4, N - 1, joueur)
@@ -392,22 +392,22 @@ suivant:    nombre += 1
                                 ' index 5. Its tag stays "?" and its value is 0.
                                 Rack(i).Image = imageJk(Asc(jeton) - 64).Image
                                 Rack(i).Tag = "?"
-                                V(lig, col) = 0
+                                V(col, lig) = 0
                             End If
                             Rack(i).Refresh()
                             ' Placed tiles are disabled so they cannot be moved again.
                             Rack(i).Enabled = False
-                            B(lig, col) = jeton
-                            A(lig, col, N - 1) = jeton
+                            B(col, lig) = jeton
+                            A(col, lig, N - 1) = jeton
                         End If
                     End If
                 End If
                 i = i + 1
             Loop
             If direction = "H" Then
-                lig = lig + 1
-            Else
                 col = col + 1
+            Else
+                lig = lig + 1
             End If
         Next
     End Sub
