@@ -240,7 +240,7 @@ Partial Friend Class FormA
     ''' puis N avance et le rack est complété.
     ''' </summary>
     Public Sub MEntrainement()
-        Dim I, L, NBPJ, LTest, I2, K2, jetonfou As Short
+        Dim I, L, NBPJ, LTest, nbvoyelle, nbconsonne, nbjoker As Short
         Dim lettre As String
         Dim CompJetonPos(7) As Short
         For I = 0 To 6
@@ -251,8 +251,8 @@ Partial Friend Class FormA
             If TESTJETONSURRACK(I, HAUTDURACK) Then
                 NBPJ += 1
                 lettre = Rack(I).Tag
-                If InStr(VOYELLES, lettre) > 0 Then I2 += 1 Else K2 += 1
-                If lettre = "?" Then jetonfou += 1
+                If InStr(VOYELLES, lettre) > 0 Then nbvoyelle += 1 Else nbconsonne += 1
+                If lettre = "?" Then nbjoker += 1
                 L = CShort((Rack(I).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
                 PLACE(L, NUMRACK) = 1
                 CompJetonPos(L) = I
@@ -291,7 +291,7 @@ Partial Friend Class FormA
             Next I
         End If
         N = N + 1
-        If LTest = 0 Then Tirage(NBPJ, I2, K2, jetonfou)
+        If LTest = 0 Then Tirage(NBPJ, nbvoyelle, nbconsonne, nbjoker)
         NumCoup.Text = Str(N)
         CoupN.Text = "Coup n°" & Str(N)
         If FIN_PARTIE Then Exit Sub

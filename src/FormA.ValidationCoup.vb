@@ -40,12 +40,12 @@ Partial Friend Class FormA
 		
 		Dim I, L As Short
 		Dim LTest As Short
-		Dim jetonfou As Short
-		Dim I2, K2 As Short
-		' A = Chaîne lettre placée à la position K
+		Dim nbjoker As Short
+		Dim nbvoyelle, nbconsonne As Short
+		' lettre = Chaîne lettre placée à la position K
 		' NBPJ = Nombre  de jetons présents sur le rack
 		' LN=indice case où se trouve lettre courante (cf. CaseLettre en module 1)
-		Dim A As String
+		Dim lettre As String
 		Dim NBPJ, LN As Short
 		Dim CompJetonPos(7) As Short
 		Dim jetonposdebut(7) As Short
@@ -57,22 +57,22 @@ Partial Friend Class FormA
 			PLACE(I, NUMRACK) = 0
 		Next I
 		HISTORIQUE(0, N + 1, 1) = ""
-		I2 = 0
-		K2 = 0
-		jetonfou = 0
+		nbvoyelle = 0
+		nbconsonne = 0
+		nbjoker = 0
 		For I = 0 To NBJETONTOTAL - 1
 			If TESTJETONSURRACK(I, HAUTDURACK) Then
 				NBPJ = NBPJ + 1
-				A = Rack(I).Tag
-				' I2 counts vowels including the blank "?", K2 counts consonants, and jetonfou
+				lettre = Rack(I).Tag
+				' nbvoyelle counts vowels including the blank "?", nbconsonne counts consonants, and nbjoker
 				' counts blanks alone. All three are passed to Tirage.
-				If A = "A" Or A = "E" Or A = "I" Or A = "O" Or A = "U" Or A = "?" Then
-					I2 = I2 + 1
-					If A = "?" Then
-						jetonfou = jetonfou + 1
+				If lettre = "A" Or lettre = "E" Or lettre = "I" Or lettre = "O" Or lettre = "U" Or lettre = "?" Then
+					nbvoyelle = nbvoyelle + 1
+					If lettre = "?" Then
+						nbjoker = nbjoker + 1
 					End If
 				Else
-					K2 = K2 + 1
+					nbconsonne = nbconsonne + 1
 				End If
 				' Slot index comes from the tile's left offset over a pitch of LARGEURJETON - 1,
 				' rounded to nearest. With a width of 40, a tile at GAUCHEDURACK + 78 maps to slot
@@ -128,7 +128,7 @@ Partial Friend Class FormA
 			CompJetonPos(I) = 0
 			jetonposdebut(I) = 0
 		Next I
-		Tirage(NBPJ, I2, K2, jetonfou)
+		Tirage(NBPJ, nbvoyelle, nbconsonne, nbjoker)
 		' N still advances at game end, so the move log, which reads up to N - 2 in "libre",
 		' includes this last move.
 		If FIN_PARTIE Then
@@ -146,12 +146,12 @@ Partial Friend Class FormA
 		Dim NBPJ As Short
 		Dim I, J, L As Short
 		Dim LTest As Short
-		Dim jetonfou As Short
-		Dim I2, K2 As Short
-		' A = Chaîne lettre placée à la position K
+		Dim nbjoker As Short
+		Dim nbvoyelle, nbconsonne As Short
+		' lettre = Chaîne lettre placée à la position K
 		' NBPJ = Nombre  de jetons présents sur le rack
 		' LN=indice case où se trouve lettre courante (cf. CaseLettre en module 1)
-		Dim A As String
+		Dim lettre As String
 		Dim LN As Short
 		Dim CompJetonPos(7) As Short
 		Dim jetonposdebut(7) As Short
@@ -294,20 +294,20 @@ Partial Friend Class FormA
 			For J = 1 To 2
 				HISTORIQUE(0, N, J) = ""
 			Next J
-			I2 = 0
-			K2 = 0
-			jetonfou = 0
+			nbvoyelle = 0
+			nbconsonne = 0
+			nbjoker = 0
 			For I = 0 To NBJETONTOTAL - 1
 				If TESTJETONSURRACK(I, HAUTDURACK) Then
 					NBPJ = NBPJ + 1
-					A = Rack(I).Tag
-					If A = "A" Or A = "E" Or A = "I" Or A = "O" Or A = "U" Or A = "?" Then
-						I2 = I2 + 1
-						If A = "?" Then
-							jetonfou = jetonfou + 1
+					lettre = Rack(I).Tag
+					If lettre = "A" Or lettre = "E" Or lettre = "I" Or lettre = "O" Or lettre = "U" Or lettre = "?" Then
+						nbvoyelle = nbvoyelle + 1
+						If lettre = "?" Then
+							nbjoker = nbjoker + 1
 						End If
 					Else
-						K2 = K2 + 1
+						nbconsonne = nbconsonne + 1
 					End If
 					LN = CShort(CDec((Rack(I).Left - GAUCHEDURACK) / (LARGEURJETON - 1)))
 					PLACE(LN, NUMRACK) = 1
@@ -338,13 +338,13 @@ Partial Friend Class FormA
 			CompJetonPos(I) = 0
 			jetonposdebut(I) = 0
 		Next I
-        Tirage(NBPJ, I2, K2, jetonfou)
+        Tirage(NBPJ, nbvoyelle, nbconsonne, nbjoker)
         If Not FIN_PARTIE Then LancerChrono()
 	End Sub
 	
     Public Sub RemplirCarnet()
         Dim indice, J As Short
-        Dim A, B, L, C, M, P As String
+        Dim numero, lettres, mot, position, points, cumul As String
         Dim NomJoueur As String
         ' Any failing statement is skipped and the log keeps whatever was appended so far.
         On Error Resume Next
@@ -355,26 +355,26 @@ Partial Friend Class FormA
                 For indice = 1 To N - 1
                     ' Str gives positive numbers a leading space, so Str(7) = " 7" and Right(…, 2)
                     ' keeps round numbers aligned up to 99.
-                    A = Microsoft.VisualBasic.Right(Str(indice), 2) & ":"
-                    Form4.Text1.Text = Form4.Text1.Text & A
+                    numero = Microsoft.VisualBasic.Right(Str(indice), 2) & ":"
+                    Form4.Text1.Text = Form4.Text1.Text & numero
                     NomJoueur = Microsoft.VisualBasic.Left(JOUEUR1, 9)
                     ' Each Space(n - Len(previous field)) pads the previous field to a fixed
                     ' column width.
-                    Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(A)) & NomJoueur
+                    Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(numero)) & NomJoueur
                     ' A "-" marker stored under the following round denotes a letter exchange for
                     ' this round.
                     If HISTORIQUE(8, indice + 1, 1) <> "-" Then
 
-                        B = HISTORIQUE(0, indice, 1) & HISTORIQUE(1, indice, 1)
-                        Form4.Text1.Text = Form4.Text1.Text & Space(10 - Len(NomJoueur)) & B
-                        L = RJock((indice), 1)
-                        Form4.Text1.Text = Form4.Text1.Text & Space(9 - Len(B)) & L
-                        C = coord((indice), 1)
-                        Form4.Text1.Text = Form4.Text1.Text & Space(16 - Len(L)) & C
-                        M = HISTORIQUE(6, indice, 1)
-                        Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(C)) & M
-                        P = HISTORIQUE(7, indice, 1)
-                        Form4.Text1.Text = Form4.Text1.Text & Space(5 - Len(M)) & P
+                        lettres = HISTORIQUE(0, indice, 1) & HISTORIQUE(1, indice, 1)
+                        Form4.Text1.Text = Form4.Text1.Text & Space(10 - Len(NomJoueur)) & lettres
+                        mot = RJock((indice), 1)
+                        Form4.Text1.Text = Form4.Text1.Text & Space(9 - Len(lettres)) & mot
+                        position = coord((indice), 1)
+                        Form4.Text1.Text = Form4.Text1.Text & Space(16 - Len(mot)) & position
+                        points = HISTORIQUE(6, indice, 1)
+                        Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(position)) & points
+                        cumul = HISTORIQUE(7, indice, 1)
+                        Form4.Text1.Text = Form4.Text1.Text & Space(5 - Len(points)) & cumul
                         Form4.Text1.Text = Form4.Text1.Text & sl
                     Else
                         Form4.Text1.Text = Form4.Text1.Text & Space(10 - Len(NomJoueur)) & HISTORIQUE(0, indice, 1) & HISTORIQUE(1, indice, 1) & "  [Changement de lettres]" & sl
@@ -391,23 +391,23 @@ Partial Friend Class FormA
                         Else
                             NomJoueur = JOUEUR2
                         End If
-                        A = Microsoft.VisualBasic.Right(Str(indice), 2) & ":"
-                        Form4.Text1.Text = Form4.Text1.Text & A
+                        numero = Microsoft.VisualBasic.Right(Str(indice), 2) & ":"
+                        Form4.Text1.Text = Form4.Text1.Text & numero
                         NomJoueur = Microsoft.VisualBasic.Left(NomJoueur, 9)
-                        Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(A)) & NomJoueur
+                        Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(numero)) & NomJoueur
                         If HISTORIQUE(8, indice + 1, 1) <> "-" Then
                             If HISTORIQUE(6, indice, J) <> "0" Then
 
-                                B = HISTORIQUE(0, indice, J) & HISTORIQUE(1, indice, J)
-                                Form4.Text1.Text = Form4.Text1.Text & Space(10 - Len(NomJoueur)) & B
-                                L = RJock((indice), J)
-                                Form4.Text1.Text = Form4.Text1.Text & Space(9 - Len(B)) & L
-                                C = coord((indice), J)
-                                Form4.Text1.Text = Form4.Text1.Text & Space(16 - Len(L)) & C
-                                M = HISTORIQUE(6, indice, J)
-                                Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(C)) & M
-                                P = HISTORIQUE(7, indice, J)
-                                Form4.Text1.Text = Form4.Text1.Text & Space(5 - Len(M)) & P
+                                lettres = HISTORIQUE(0, indice, J) & HISTORIQUE(1, indice, J)
+                                Form4.Text1.Text = Form4.Text1.Text & Space(10 - Len(NomJoueur)) & lettres
+                                mot = RJock((indice), J)
+                                Form4.Text1.Text = Form4.Text1.Text & Space(9 - Len(lettres)) & mot
+                                position = coord((indice), J)
+                                Form4.Text1.Text = Form4.Text1.Text & Space(16 - Len(mot)) & position
+                                points = HISTORIQUE(6, indice, J)
+                                Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(position)) & points
+                                cumul = HISTORIQUE(7, indice, J)
+                                Form4.Text1.Text = Form4.Text1.Text & Space(5 - Len(points)) & cumul
                                 Form4.Text1.Text = Form4.Text1.Text & sl
                             Else
                                 Form4.Text1.Text = Form4.Text1.Text & Space(10 - Len(NomJoueur)) & HISTORIQUE(0, indice, J) & HISTORIQUE(1, indice, J) & "  [Tour passé]" & sl
@@ -427,25 +427,25 @@ Partial Friend Class FormA
                     Else
                         NomJoueur = JOUEUR1
                     End If
-                    A = Microsoft.VisualBasic.Right(Str(indice), 2) & ":"
-                    Form4.Text1.Text = Form4.Text1.Text & A
+                    numero = Microsoft.VisualBasic.Right(Str(indice), 2) & ":"
+                    Form4.Text1.Text = Form4.Text1.Text & numero
                     NomJoueur = Microsoft.VisualBasic.Left(NomJoueur, 9)
-                    Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(A)) & NomJoueur
+                    Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(numero)) & NomJoueur
                     ' In "libre" the exchange marker sits two indices ahead, matching the
                     ' HISTORIQUE(0, N + 1, 1) entry written per move.
                     If HISTORIQUE(8, indice + 2, 1) <> "-" Then
                         If HISTORIQUE(6, indice, 1) <> "0" Then
 
-                            B = HISTORIQUE(0, indice, 1) & HISTORIQUE(1, indice, 1)
-                            Form4.Text1.Text = Form4.Text1.Text & Space(10 - Len(NomJoueur)) & B
-                            L = RJock((indice), 1)
-                            Form4.Text1.Text = Form4.Text1.Text & Space(9 - Len(B)) & L
-                            C = coord((indice), 1)
-                            Form4.Text1.Text = Form4.Text1.Text & Space(16 - Len(L)) & C
-                            M = HISTORIQUE(6, indice, 1)
-                            Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(C)) & M
-                            P = HISTORIQUE(7, indice, 1)
-                            Form4.Text1.Text = Form4.Text1.Text & Space(5 - Len(M)) & P
+                            lettres = HISTORIQUE(0, indice, 1) & HISTORIQUE(1, indice, 1)
+                            Form4.Text1.Text = Form4.Text1.Text & Space(10 - Len(NomJoueur)) & lettres
+                            mot = RJock((indice), 1)
+                            Form4.Text1.Text = Form4.Text1.Text & Space(9 - Len(lettres)) & mot
+                            position = coord((indice), 1)
+                            Form4.Text1.Text = Form4.Text1.Text & Space(16 - Len(mot)) & position
+                            points = HISTORIQUE(6, indice, 1)
+                            Form4.Text1.Text = Form4.Text1.Text & Space(4 - Len(position)) & points
+                            cumul = HISTORIQUE(7, indice, 1)
+                            Form4.Text1.Text = Form4.Text1.Text & Space(5 - Len(points)) & cumul
                             Form4.Text1.Text = Form4.Text1.Text & sl
                         Else
                             Form4.Text1.Text = Form4.Text1.Text & Space(10 - Len(NomJoueur)) & HISTORIQUE(0, indice, 1) & HISTORIQUE(1, indice, 1) & "  [Mot non valide]" & sl
