@@ -9,13 +9,9 @@ Partial Friend Class FormA
 		Dim LetsurRack(14) As String
 		Dim LetirerRack(7) As Short
 		
-		Dim i, indextab, NumRack1, ILettreRacktmp3, ILettreRacktmp4 As Short
+		Dim i, indextab, indexImage, nbLettresMalPlacees As Short
 		Dim slt, VslotH, VslotV As Short
 		Dim j, c, c1, compteur, Compteurjoueur As Short
-		
-		Dim Lettreintouchable As String
-		
-		Dim Mtmp As String
 		
 		Dim Ltmp1 As String
 		If PauseChrono.Checked Then SPause()
@@ -48,8 +44,8 @@ Partial Friend Class FormA
 		' A "-" in row 8 marks a move of misplaced letters: row 9 holds the letters played and row
 		' 10 the rack letters they replaced, position by position.
 		If HISTORIQUE(8, N, 1) = "-" Then 'lettres mal placées
-			ILettreRacktmp3 = Len(HISTORIQUE(9, N, 1))
-			For i = 1 To ILettreRacktmp3
+			nbLettresMalPlacees = Len(HISTORIQUE(9, N, 1))
+			For i = 1 To nbLettresMalPlacees
 				Letjoue(i) = Mid(HISTORIQUE(9, N, 1), i, 1)
 				LetsurRack(i) = Mid(HISTORIQUE(10, N, 1), i, 1)
 			Next i
@@ -62,17 +58,17 @@ Partial Friend Class FormA
 			For i = 0 To NBJETONTOTAL - 1
 				If TESTJETONSURRACK(i, HAUTDURACK) Then
 					Ltmp1 = Rack(i).Tag
-					For indextab = 1 To ILettreRacktmp3
+					For indextab = 1 To nbLettresMalPlacees
 						' LetirerRack marks each history position once, so two identical rack
 						' tiles are matched to two different positions.
 						If Ltmp1 = LetsurRack(indextab) And LetirerRack(indextab) = 0 Then
 							LetirerRack(indextab) = 1
 							' "?" has code 63, which gives -1 and is clamped to 0, the same image
 							' that blanks get back on the rack below.
-							NumRack1 = Asc(Letjoue(indextab)) - 64
-							If NumRack1 < 0 Then NumRack1 = 0
-							Rack(i).Image = ImageGLOBAL(NumRack1).Image
-							Rack(i).Tag = ImageGLOBAL(NumRack1).Tag
+							indexImage = Asc(Letjoue(indextab)) - 64
+							If indexImage < 0 Then indexImage = 0
+							Rack(i).Image = ImageGLOBAL(indexImage).Image
+							Rack(i).Tag = ImageGLOBAL(indexImage).Tag
 							' The rack letter goes back to the bag and the played letter is taken
 							' out, so the bag keeps the same number of tiles.
 							Form2.AjouterLettreSac(LetsurRack(indextab)) 'on ajoute le jeton au sac
@@ -316,8 +312,8 @@ Partial Friend Class FormA
         ' bien à placer les lettres du mot sur le tableau
         ' indiquer le rack source pour mettre à jour
         ' en fait contrôler sur le rack (à voir indiqué dans le tableau)
-        Dim i, IMOT, idx, idx1 As Short
-        Dim VslotH, VslotV As Short
+        Dim i, IMOT, idx As Short
+        Dim lig, sensMot As Short
         Dim coord As String
         Dim tmpmot As String
         Dim slt As Short
@@ -340,12 +336,12 @@ Partial Friend Class FormA
         End If
 
         ' A letter from A to O first means the letter gives the row and the number the starting
-        ' column, so the word runs across. For example, "H8" gives VslotH = 7 and i = 7, and the
+        ' column, so the word runs across. For example, "H8" gives lig = 7 and i = 7, and the
         ' first tile goes to B(8, 8). A number first lays the word down a column instead.
         If Asc(Strings.Left(coord, 1)) >= 65 And Asc(Strings.Left(coord, 1)) <= 79 Then
             'si le premier caractère est une lettre alors la colonne est indiquée en premier
-            VslotV = 1
-            VslotH = Asc(Strings.Left(coord, 1)) - 65
+            sensMot = 1
+            lig = Asc(Strings.Left(coord, 1)) - 65
             coord = Strings.Right(coord, Len(coord) - 1)
             If Val(coord) < 1 Or Val(coord) > 15 Then
                 'gestion erreur coord hors plage
@@ -354,8 +350,8 @@ Partial Friend Class FormA
             'l'index de la ligne sur la grille demarre a zero donc 14 = 15 - 1 ...
             i = Val(coord) - 1
         Else
-            VslotV = 2
-            VslotH = Asc(Strings.Right(coord, 1)) - 65
+            sensMot = 2
+            lig = Asc(Strings.Right(coord, 1)) - 65
             coord = Strings.Left(coord, Len(coord) - 1)
             If Val(coord) < 1 Or Val(coord) > 15 Then
                 'gestion erreur coord hors plage
@@ -365,7 +361,7 @@ Partial Friend Class FormA
             i = Val(coord) - 1
         End If
 
-        If VslotV = 1 Then
+        If sensMot = 1 Then
             ' i is the 0-based start, so a word fits while i plus its length stays at most 15.
             ' Starting at 9 (i = 8), seven letters end on 15 and eight are refused.
             If i + Len(tmpmot) > 15 Then
@@ -384,32 +380,32 @@ Partial Friend Class FormA
                         ' the word takes two different tiles.
                         If LCase(let_rack(idx)) = LCase(Mid(tmpmot, IMOT, 1)) And alettre(idx) <> 1 Then
                             ' il existe une case libre pour poser la lettre sur la grille
-                            If B((i + IMOT), VslotH + 1) = "" Then
+                            If B((i + IMOT), lig + 1) = "" Then
                                 'memoriser le numero de la case du rack
                                 slt = Convert.ToInt16((CInt(Rack(n_place(idx)).Left) - GAUCHEDURACK) / (LARGEURJETON - 1))
 
                                 Rack(n_place(idx)).Left = XMINGRILLE + (((i + IMOT) - 1) * LARGEURJETON)
-                                Rack(n_place(idx)).Top = YMINGRILLE + ((VslotH + 1 - 1) * HAUTEURJETON)
+                                Rack(n_place(idx)).Top = YMINGRILLE + ((lig + 1 - 1) * HAUTEURJETON)
                                 Rack(n_place(idx)).Refresh()
                                 alettre(idx) = 1
-                                BCOURANT(i + IMOT, VslotH + 1) = Rack(n_place(idx)).Tag
+                                BCOURANT(i + IMOT, lig + 1) = Rack(n_place(idx)).Tag
                                 PLACE(slt, NUMRACK) = 0
                                 Exit For
                             End If
                         End If
                     Else
                         If let_rack(idx) = "?" And alettre(idx) <> 1 Then
-                            If B((i + IMOT), VslotH + 1) = "" Then
+                            If B((i + IMOT), lig + 1) = "" Then
 
                                 slt = Convert.ToInt16((CInt(Rack(n_place(idx)).Left) - GAUCHEDURACK) / (LARGEURJETON - 1))
 
                                 Rack(n_place(idx)).Left = XMINGRILLE + (((i + IMOT) - 1) * LARGEURJETON)
-                                Rack(n_place(idx)).Top = YMINGRILLE + ((VslotH + 1 - 1) * HAUTEURJETON)
+                                Rack(n_place(idx)).Top = YMINGRILLE + ((lig + 1 - 1) * HAUTEURJETON)
                                 alettre(idx) = 1
 
                                 Rack(n_place(idx)).Image = imageJk(Asc(Mid(tmpmot, IMOT, 1)) - 64).Image
                                 Rack(n_place(idx)).Refresh()
-                                BCOURANT(i + IMOT, VslotH + 1) = "?"
+                                BCOURANT(i + IMOT, lig + 1) = "?"
                                 PLACE(slt, NUMRACK) = 0
                                 nbJoK = nbJoK + 1
                                 ' Blank letters go into JOK from index 1 in the order they are
@@ -422,7 +418,7 @@ Partial Friend Class FormA
                 Next idx
             Next IMOT
         Else
-            If VslotH + Len(tmpmot) > 15 Then
+            If lig + Len(tmpmot) > 15 Then
                 'le mot depasse de la grille : non traite
                 Exit Function
             End If
@@ -431,30 +427,30 @@ Partial Friend Class FormA
                 For idx = 1 To nb_lettrerack
                     If IsLCase(Mid(tmpmot, IMOT, 1)) Then
                         If LCase(let_rack(idx)) = LCase(Mid(tmpmot, IMOT, 1)) And alettre(idx) <> 1 Then
-                            If B(i + 1, VslotH + IMOT) = "" Then
+                            If B(i + 1, lig + IMOT) = "" Then
 
                                 slt = Convert.ToInt16((CInt(Rack(n_place(idx)).Left) - GAUCHEDURACK) / (LARGEURJETON - 1))
                                 Rack(n_place(idx)).Left = XMINGRILLE + (((i + 1) - 1) * LARGEURJETON)
-                                Rack(n_place(idx)).Top = YMINGRILLE + ((VslotH + IMOT - 1) * HAUTEURJETON)
+                                Rack(n_place(idx)).Top = YMINGRILLE + ((lig + IMOT - 1) * HAUTEURJETON)
                                 Rack(n_place(idx)).Refresh()
                                 alettre(idx) = 1
-                                BCOURANT(i + 1, VslotH + IMOT) = Rack(n_place(idx)).Tag
+                                BCOURANT(i + 1, lig + IMOT) = Rack(n_place(idx)).Tag
                                 PLACE(slt, NUMRACK) = 0
                                 Exit For
                             End If
                         End If
                     Else
                         If let_rack(idx) = "?" And alettre(idx) <> 1 Then
-                            If B(i + 1, VslotH + IMOT) = "" Then
+                            If B(i + 1, lig + IMOT) = "" Then
                                 slt = Convert.ToInt16((CInt(Rack(n_place(idx)).Left) - GAUCHEDURACK) / (LARGEURJETON - 1))
 
                                 Rack(n_place(idx)).Left = XMINGRILLE + (((i + 1) - 1) * LARGEURJETON)
-                                Rack(n_place(idx)).Top = YMINGRILLE + ((VslotH + IMOT - 1) * HAUTEURJETON)
+                                Rack(n_place(idx)).Top = YMINGRILLE + ((lig + IMOT - 1) * HAUTEURJETON)
                                 alettre(idx) = 1
 
                                 Rack(n_place(idx)).Image = imageJk(Asc(Mid(tmpmot, IMOT, 1)) - 64).Image
                                 Rack(n_place(idx)).Refresh()
-                                BCOURANT(i + 1, VslotH + IMOT) = "?"
+                                BCOURANT(i + 1, lig + IMOT) = "?"
                                 PLACE(slt, NUMRACK) = 0
                                 nbJoK = nbJoK + 1
                                 JOK(nbJoK) = Mid(tmpmot, IMOT, 1)
@@ -538,12 +534,12 @@ Partial Friend Class FormA
     End Sub
 
     Private Sub Button6_Click_3(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-        Dim lkj, mkj As Integer
-        For lkj = 1 To 15
-            For mkj = 1 To 15
+        Dim i, j As Integer
+        For i = 1 To 15
+            For j = 1 To 15
                 ' Debugging aid: shows BCOURANT for each cell filled in B.
-                If B(lkj, mkj) <> "" Then
-                    MsgBox("Bcourant(" & Str(lkj) & "," & Str(mkj) & ") " & BCOURANT(lkj, mkj))
+                If B(i, j) <> "" Then
+                    MsgBox("Bcourant(" & Str(i) & "," & Str(j) & ") " & BCOURANT(i, j))
                 End If
             Next
         Next

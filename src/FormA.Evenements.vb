@@ -120,8 +120,8 @@ ControlError:
     Private Sub Rack_DragDrop1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Rack.DragDrop
         Dim I, j, i1, j1, K, i2, i3, l, m, n As Short
         Dim Index As Short
-        Dim dum(7) As Short
-        Dim i4, l2 As Short
+        Dim jetonDeCase(7) As Short
+        Dim caseCible, caseOrigine As Short
         Dim i5, j5 As Short
 
         Index = Rack.GetIndex(DirectCast(sender, PictureBox))
@@ -140,24 +140,24 @@ ControlError:
 
             ' With a slot width of 29, an origin 58 pixels right of GAUCHEDURACK is slot 2. CShort
             ' rounds to the nearest value, so small pixel offsets still land on the right slot.
-            l2 = CShort((XORIGINE - GAUCHEDURACK) / (LARGEURJETON - 1))
-            i4 = CShort((Rack(Index).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
+            caseOrigine = CShort((XORIGINE - GAUCHEDURACK) / (LARGEURJETON - 1))
+            caseCible = CShort((Rack(Index).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
 
             ' A slot of 7 or more means the tile did not start on the rack, so it is handled as a
             ' return from the board.
-            If l2 < 7 Then
-                If l2 <> i4 Then
+            If caseOrigine < 7 Then
+                If caseOrigine <> caseCible Then
                     ' Builds a map from slot to tile index for every tile at rack height, so
                     ' neighbours can be shifted by slot.
                     For n = 0 To 101
                         If TESTJETONSURRACK(n, HAUTDURACK) Then
                             j5 = CShort((Rack(n).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
-                            dum(j5) = n
+                            jetonDeCase(j5) = n
                         End If
                     Next
 
                     'init place
-                    PLACE(l2, NUMRACK) = 0
+                    PLACE(caseOrigine, NUMRACK) = 0
 
                     'real dep
                     Rack(K).Left = Rack(Index).Left
@@ -165,9 +165,9 @@ ControlError:
 
                     ' The target tile moves one slot toward the freed origin. The run of tiles
                     ' next to it moves too, until the first free slot, which becomes taken.
-                    If (l2 < i4) Then
+                    If (caseOrigine < caseCible) Then
                         l = 0
-                        For m = i4 - 1 To l2 + 1 Step -1
+                        For m = caseCible - 1 To caseOrigine + 1 Step -1
                             ' l stops the shift once a free slot has been filled, so only one
                             ' contiguous run moves.
                             If l = 1 Then Exit For
@@ -176,9 +176,9 @@ ControlError:
                                     PLACE(m - 1, NUMRACK) = 1
                                     l = 1
                                 End If
-                                Rack(dum(m)).Left -= LARGEURJETON - 1
+                                Rack(jetonDeCase(m)).Left -= LARGEURJETON - 1
 
-                                Rack(dum(m)).Refresh()
+                                Rack(jetonDeCase(m)).Refresh()
                                 JouerSons("deplacement")
                             Else
                                 Exit For
@@ -187,17 +187,17 @@ ControlError:
                         Rack(Index).Left -= LARGEURJETON - 1
                         JouerSons("deplacement")
 
-                        PLACE(i4 - 1, NUMRACK) = 1
+                        PLACE(caseCible - 1, NUMRACK) = 1
                     Else
                         l = 0
-                        For m = i4 + 1 To l2 - 1
+                        For m = caseCible + 1 To caseOrigine - 1
                             If l = 1 Then Exit For
                             If (PLACE(m, NUMRACK) = 1) Then
                                 If (PLACE(m + 1, NUMRACK) = 0) Then
                                     PLACE(m + 1, NUMRACK) = 1
                                     l = 1
                                 End If
-                                Rack(dum(m)).Left += LARGEURJETON - 1
+                                Rack(jetonDeCase(m)).Left += LARGEURJETON - 1
                             Else
                                 Exit For
                             End If
@@ -205,7 +205,7 @@ ControlError:
 
                         Rack(Index).Left += LARGEURJETON - 1
                         JouerSons("deplacement")
-                        PLACE(i4 + 1, NUMRACK) = 1
+                        PLACE(caseCible + 1, NUMRACK) = 1
 
                     End If
                     Rack(Index).Top = HAUTDURACK
