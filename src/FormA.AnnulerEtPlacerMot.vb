@@ -96,7 +96,7 @@ Partial Friend Class FormA
 				If TESTJETONSURRACK(i, HAUTDURACK) Then
 					' Inverse of the rack placement below. With LARGEURJETON = 41, a tile at
 					' GAUCHEDURACK + 80 is in slot 2.
-					slt = Convert.ToInt16((CInt(Rack(i).Left) - GAUCHEDURACK) / (LARGEURJETON - 1))
+					slt = Convert.ToInt16((Rack(i).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
 					PLACE(slt, NUMRACK) = 0
 				Else
 					
@@ -145,7 +145,7 @@ Partial Friend Class FormA
 											
 											B(i, j) = "" 'Mise a vide de la grille
 											A(i, j, indextab - 1) = "" 'mise a vide du tableau des coups
-											slt = Convert.ToInt16((CInt(Rack(c).Left) - GAUCHEDURACK) / (LARGEURJETON - 1))
+											slt = Convert.ToInt16((Rack(c).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
 											PLACE(slt, NUMRACK) = 1
 											Exit For
 										End If
@@ -382,7 +382,7 @@ Partial Friend Class FormA
                             ' il existe une case libre pour poser la lettre sur la grille
                             If B((i + IMOT), lig + 1) = "" Then
                                 'memoriser le numero de la case du rack
-                                slt = Convert.ToInt16((CInt(Rack(n_place(idx)).Left) - GAUCHEDURACK) / (LARGEURJETON - 1))
+                                slt = Convert.ToInt16((Rack(n_place(idx)).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
 
                                 Rack(n_place(idx)).Left = XMINGRILLE + (((i + IMOT) - 1) * LARGEURJETON)
                                 Rack(n_place(idx)).Top = YMINGRILLE + ((lig + 1 - 1) * HAUTEURJETON)
@@ -397,7 +397,7 @@ Partial Friend Class FormA
                         If let_rack(idx) = "?" And alettre(idx) <> 1 Then
                             If B((i + IMOT), lig + 1) = "" Then
 
-                                slt = Convert.ToInt16((CInt(Rack(n_place(idx)).Left) - GAUCHEDURACK) / (LARGEURJETON - 1))
+                                slt = Convert.ToInt16((Rack(n_place(idx)).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
 
                                 Rack(n_place(idx)).Left = XMINGRILLE + (((i + IMOT) - 1) * LARGEURJETON)
                                 Rack(n_place(idx)).Top = YMINGRILLE + ((lig + 1 - 1) * HAUTEURJETON)
@@ -429,7 +429,7 @@ Partial Friend Class FormA
                         If LCase(let_rack(idx)) = LCase(Mid(tmpmot, IMOT, 1)) And alettre(idx) <> 1 Then
                             If B(i + 1, lig + IMOT) = "" Then
 
-                                slt = Convert.ToInt16((CInt(Rack(n_place(idx)).Left) - GAUCHEDURACK) / (LARGEURJETON - 1))
+                                slt = Convert.ToInt16((Rack(n_place(idx)).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
                                 Rack(n_place(idx)).Left = XMINGRILLE + (((i + 1) - 1) * LARGEURJETON)
                                 Rack(n_place(idx)).Top = YMINGRILLE + ((lig + IMOT - 1) * HAUTEURJETON)
                                 Rack(n_place(idx)).Refresh()
@@ -442,7 +442,7 @@ Partial Friend Class FormA
                     Else
                         If let_rack(idx) = "?" And alettre(idx) <> 1 Then
                             If B(i + 1, lig + IMOT) = "" Then
-                                slt = Convert.ToInt16((CInt(Rack(n_place(idx)).Left) - GAUCHEDURACK) / (LARGEURJETON - 1))
+                                slt = Convert.ToInt16((Rack(n_place(idx)).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
 
                                 Rack(n_place(idx)).Left = XMINGRILLE + (((i + 1) - 1) * LARGEURJETON)
                                 Rack(n_place(idx)).Top = YMINGRILLE + ((lig + IMOT - 1) * HAUTEURJETON)

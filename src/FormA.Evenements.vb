@@ -401,7 +401,7 @@ ControlError:
         ' reset. The next tick after the drop handles it.
         If Val(chrono.Text) <= 0 And DRAGENCOURS = False Then
             Timer1.Enabled = False
-            chrono.Text = CStr(0) & " s"
+            chrono.Text = "0 s"
             TRestantText.Text = "Chrono : " & chrono.Text
             JouerSons("finChrono")
             MyMsgbox("Le temps de réflexion est écoulé", "Torbevel+")

@@ -72,11 +72,11 @@ Partial Friend Class FormA
         Next L1
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
         Placementcase("M4", 1, 1)
         Placementcase("L2", 4, 1)
@@ -108,11 +108,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
         Placementcase("Centrale", 8, 8)
         CASE_MULT_COURANTE = 0
@@ -127,11 +127,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
 
         Placementcase("Centrale", 8, 8)
@@ -165,11 +165,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
 
         Placementcase("Centrale", 8, 8)
@@ -203,11 +203,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
 
         Placementcase("M4", 1, 1)
@@ -244,11 +244,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
 
         Placementcase("Centrale", 8, 8)
@@ -285,11 +285,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
 
         Placementcase("Centrale", 8, 8)
@@ -314,11 +314,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
 
         Placementcase("Centrale", 8, 8)
@@ -351,11 +351,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
 
         Placementcase("Centrale", 8, 8)
@@ -387,11 +387,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
 
         Placementcase("Centrale", 8, 8)
@@ -422,11 +422,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
 
         Placementcase("Centrale", 8, 8)
@@ -456,11 +456,11 @@ Partial Friend Class FormA
 
         For L1 = 1 To 15
             For C1 = 1 To 15
-                Me.l(L1, C1) = CStr(1)
-                Me.M(L1, C1) = CStr(1)
+                Me.l(L1, C1) = "1"
+                Me.M(L1, C1) = "1"
             Next C1
         Next L1
-        Me.M(8, 8) = CStr(1) 'Pour débuter le jeu à la case centrale
+        Me.M(8, 8) = "1" 'Pour débuter le jeu à la case centrale
         'case centrale marquée comme "validée"
 
         Placementcase("Centrale", 8, 8)

@@ -38,8 +38,8 @@ Partial Friend Class FormA
         SaveSetting("Autostat", "Layout", "JMD", "1")
         TIRAGE_ALEATOIRE_OK = 0
         MODEJEU = "libre"
-        Njoueur(CShort(2)).Visible = True
-        Label1(CShort(2)).Visible = True
+        Njoueur(2).Visible = True
+        Label1(2).Visible = True
         Label11.Visible = True
 
 
@@ -73,8 +73,8 @@ Partial Friend Class FormA
         SaveSetting("Autostat", "Layout", "JMD", "2")
         TIRAGE_ALEATOIRE_OK = 0
         MODEJEU = "duplicate"
-        Njoueur(CShort(2)).Visible = True
-        Label1(CShort(2)).Visible = True
+        Njoueur(2).Visible = True
+        Label1(2).Visible = True
         Label11.Visible = True
 
 
@@ -86,8 +86,8 @@ Partial Friend Class FormA
             JOUEUR2 = "Ordi"
         End If
 
-        Njoueur(CShort(1)).Text = JOUEUR1
-        Njoueur(CShort(2)).Text = JOUEUR2
+        Njoueur(1).Text = JOUEUR1
+        Njoueur(2).Text = JOUEUR2
 
         initialisation(True)
         DebutJeu()
@@ -119,8 +119,8 @@ Partial Friend Class FormA
         TIRAGE_ALEATOIRE_OK = 0
         MODEJEU = "training"
         ' Training has no second player, so its labels are hidden.
-        Njoueur(CShort(2)).Visible = False
-        Label1(CShort(2)).Visible = False
+        Njoueur(2).Visible = False
+        Label1(2).Visible = False
         Label11.Visible = False
         ConfigTraining()
         If JOUEUR1 = "Ordi" Then
@@ -128,7 +128,7 @@ Partial Friend Class FormA
             JOUEUR2 = "Ordi"
         End If
 
-        Njoueur(CShort(1)).Text = JOUEUR1
+        Njoueur(1).Text = JOUEUR1
         initialisation(True)
         DebutJeu()
 
