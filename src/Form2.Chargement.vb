@@ -7,7 +7,7 @@ Partial Friend Class Form2
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Fills every portrait box from FormA.ImageGLOBAL when the form opens. ImageGLOBAL must
+    ''' Fills every letter's pictures from FormA.ImageGLOBAL when the form opens. ImageGLOBAL must
     ''' already hold its pictures by then, or the boxes show whatever it holds at that moment. Slot
     ''' n of ImageGLOBAL always feeds array ImageN, so the numbers must stay matched.
     ''' </summary>
@@ -20,12 +20,12 @@ Partial Friend Class Form2
         ' even integer.
         Me.Left = CInt((Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2)
 
-        '드레곤
+        'A
         For i = 0 To 7
-            ' The loop bound sets how many entries this portrait gets. 0 To 7 fills eight boxes,
+            ' The loop bound sets how many pictures this letter gets. 0 To 7 fills eight boxes,
             ' so each bound must stay within the boxes the array actually has.
             Image1(i).Image = FormA.ImageGLOBAL(1).Image
-            ' Every box gets the same 42 by 43 size so the chart lines up whatever size the source
+            ' Every box gets the same 42 by 43 size so the bag view lines up whatever size the source
             ' picture is.
             Image1(i).Size = New Size(42, 43)
             ' StretchImage scales the picture to exactly fill the box, so a source that is not
@@ -33,50 +33,50 @@ Partial Friend Class Form2
             Image1(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        '아스타로스
+        'B
         Image2(0).Image = FormA.ImageGLOBAL(2).Image
-        ' Single-entry portraits fill only index 0, so their arrays need no more than one box.
+        ' Single-picture letters fill only index 0, so their arrays need no more than one box.
         Image2(0).Size = New Size(42, 43)
         Image2(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        '스파이더맨
+        'C
         For i = 0 To 1
             Image3(i).Image = FormA.ImageGLOBAL(3).Image
             Image3(i).Size = New Size(42, 43)
             Image3(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        '아리오스
+        'D
         For i = 0 To 2
             Image4(i).Image = FormA.ImageGLOBAL(4).Image
             Image4(i).Size = New Size(42, 43)
             Image4(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        '옵티머스
+        'E
         For i = 0 To 13
-            ' At fourteen entries, 0 To 13, this is the largest group on the chart.
+            ' At fourteen entries, 0 To 13, this is the largest group in the bag.
             Image5(i).Image = FormA.ImageGLOBAL(5).Image
             Image5(i).Size = New Size(42, 43)
             Image5(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        'Image6(1)
+        'F
         Image6(0).Image = FormA.ImageGLOBAL(6).Image
         Image6(0).Size = New Size(42, 43)
         Image6(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        'Image7(1)
+        'G
         Image7(0).Image = FormA.ImageGLOBAL(7).Image
         Image7(0).Size = New Size(42, 43)
         Image7(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        'Image8(1)
+        'H
         Image8(0).Image = FormA.ImageGLOBAL(8).Image
         Image8(0).Size = New Size(42, 43)
         Image8(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        'Image9(9)
+        'I
         For i = 0 To 8
             ' This loop fills nine boxes, indexes 0 to 8.
             Image9(i).Image = FormA.ImageGLOBAL(9).Image
@@ -84,31 +84,31 @@ Partial Friend Class Form2
             Image9(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        'Image10(1)
+        'J
         Image10(0).Image = FormA.ImageGLOBAL(10).Image
         Image10(0).Size = New Size(42, 43)
         Image10(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        'Image11(1)
+        'K
         Image11(0).Image = FormA.ImageGLOBAL(11).Image
         Image11(0).Size = New Size(42, 43)
         Image11(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        '아리나
+        'L
         For i = 0 To 3
             Image12(i).Image = FormA.ImageGLOBAL(12).Image
             Image12(i).Size = New Size(42, 43)
             Image12(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        'Image13(2)
+        'M
         For i = 0 To 1
             Image13(i).Image = FormA.ImageGLOBAL(13).Image
             Image13(i).Size = New Size(42, 43)
             Image13(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        '세라피
+        'N
         For i = 0 To 5
             Image14(i).Image = FormA.ImageGLOBAL(14).Image
             Image14(i).Size = New Size(42, 43)
@@ -116,74 +116,74 @@ Partial Friend Class Form2
         Next i
 
 
-        '루빈
+        'O
         For i = 0 To 4
             Image15(i).Image = FormA.ImageGLOBAL(15).Image
             Image15(i).Size = New Size(42, 43)
             Image15(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        'Image16
+        'P
         For i = 0 To 1
             Image16(i).Image = FormA.ImageGLOBAL(16).Image
             Image16(i).Size = New Size(42, 43)
             Image16(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        'Image17(2)
+        'Q
         Image17(0).Image = FormA.ImageGLOBAL(17).Image
         Image17(0).Size = New Size(42, 43)
         Image17(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        'Image18(5)
+        'R
         For i = 0 To 5
             Image18(i).Image = FormA.ImageGLOBAL(18).Image
             Image18(i).Size = New Size(42, 43)
             Image18(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        'Image19
+        'S
         For i = 0 To 6
             Image19(i).Image = FormA.ImageGLOBAL(19).Image
             Image19(i).Size = New Size(42, 43)
             Image19(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        'Image20(5)
+        'T
         For i = 0 To 5
             Image20(i).Image = FormA.ImageGLOBAL(20).Image
             Image20(i).Size = New Size(42, 43)
             Image20(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        'Image21(4)
+        'U
         For i = 0 To 4
             Image21(i).Image = FormA.ImageGLOBAL(21).Image
             Image21(i).Size = New Size(42, 43)
             Image21(i).SizeMode = PictureBoxSizeMode.StretchImage
         Next i
 
-        'Image22
+        'V
         Image22(0).Image = FormA.ImageGLOBAL(22).Image
         Image22(0).Size = New Size(42, 43)
         Image22(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        'Image23
+        'W
         Image23(0).Image = FormA.ImageGLOBAL(23).Image
         Image23(0).Size = New Size(42, 43)
         Image23(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        'Image24
+        'X
         Image24(0).Image = FormA.ImageGLOBAL(24).Image
         Image24(0).Size = New Size(42, 43)
         Image24(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        'Image25
+        'Y
         Image25(0).Image = FormA.ImageGLOBAL(25).Image
         Image25(0).Size = New Size(42, 43)
         Image25(0).SizeMode = PictureBoxSizeMode.StretchImage
 
-        'Image26
+        'Z
         Image26(0).Image = FormA.ImageGLOBAL(26).Image
         Image26(0).Size = New Size(42, 43)
         Image26(0).SizeMode = PictureBoxSizeMode.StretchImage

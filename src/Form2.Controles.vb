@@ -1,11 +1,11 @@
 Partial Class Form2
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' 104 slots (0 to 103), so a chip value up to 103 can serve directly as its own index and 100
-    ''' stays in range. Short caps a count at 32767, and Visual Basic checks overflow by default, so
+    ''' 104 slots (0 to 103), so a letter's code, Asc("A") = 65 to Asc("Z") = 90, serves directly
+    ''' as its index. Short caps a count at 32767, and Visual Basic checks overflow by default, so
     ''' going past that raises an OverflowException rather than wrapping.
     ''' </summary>
-    Dim JETON(0 To 103) As Short	 'JETONS  1,2,5,10,20,50,100
+    Dim NBTIRES(0 To 103) As Short	 'tuiles de chaque lettre sorties du sac
     ''' <summary>
     ''' Booleans start as False, so every object reads as unavailable until an entry is set to True.
     ''' </summary>

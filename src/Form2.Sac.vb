@@ -5,13 +5,13 @@ Partial Friend Class Form2
 
 	''' <summary>
 	''' One tile of this letter leaves the bag (drawn): one more of its pictures is hidden, from the
-	''' end of its row. JETON(Asc(letter)) counts the tiles of the letter out of the bag, so the view
+	''' end of its row. NBTIRES(Asc(letter)) counts the tiles of the letter out of the bag, so the view
 	''' starts full, as the designer shows it. A letter with no picture ("?") changes nothing.
 	''' </summary>
 	Public Sub RetirerLettreSac(ByVal lettre As String)
 		Dim n As Short = NbImagesLettre(lettre)
 		If n = 0 Then Exit Sub
-		If JETON(Asc(lettre)) < n Then JETON(Asc(lettre)) = JETON(Asc(lettre)) + 1
+		If NBTIRES(Asc(lettre)) < n Then NBTIRES(Asc(lettre)) = NBTIRES(Asc(lettre)) + 1
 		AfficherLettre(lettre, n)
 	End Sub
 
@@ -22,7 +22,7 @@ Partial Friend Class Form2
 	Public Sub AjouterLettreSac(ByVal lettre As String)
 		Dim n As Short = NbImagesLettre(lettre)
 		If n = 0 Then Exit Sub
-		If JETON(Asc(lettre)) > 0 Then JETON(Asc(lettre)) = JETON(Asc(lettre)) - 1
+		If NBTIRES(Asc(lettre)) > 0 Then NBTIRES(Asc(lettre)) = NBTIRES(Asc(lettre)) - 1
 		AfficherLettre(lettre, n)
 	End Sub
 
@@ -45,11 +45,11 @@ Partial Friend Class Form2
 		Return n
 	End Function
 
-	' The first n - JETON pictures of the letter show the tiles still in the bag.
+	' The first n - NBTIRES pictures of the letter show the tiles still in the bag.
 	Private Sub AfficherLettre(ByVal lettre As String, ByVal n As Short)
 		Dim i As Short
 		For i = 0 To n - 1
-			ImageLettre(lettre, i).Visible = (i < n - JETON(Asc(lettre)))
+			ImageLettre(lettre, i).Visible = (i < n - NBTIRES(Asc(lettre)))
 		Next i
 	End Sub
 
