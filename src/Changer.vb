@@ -32,10 +32,8 @@ Public Class Changer
 	End Sub
 	
 	Private Sub Rack_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Rack.Click
-        Dim Index As Short = Rack.GetIndex((eventSender))
-        Dim Reponse As String
-        Reponse = MsgBox("Confirmez-vous le remplacement de la lettre " & Rack(Index).Tag & " ?", MsgBoxStyle.YesNo, "Changement d'une lettre")
-        If Reponse = MsgBoxResult.Yes Then
+        Dim Index As Short = Rack.GetIndex(eventSender)
+        If MsgBox("Confirmez-vous le remplacement de la lettre " & Rack(Index).Tag & " ?", MsgBoxStyle.YesNo, "Changement d'une lettre") = MsgBoxResult.Yes Then
             FormA.LETTRESREMPLACEMENT = Rack(Index).Tag
             Me.Close()
         End If
@@ -43,9 +41,7 @@ Public Class Changer
 	End Sub
 	
 	Private Sub Label1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label1.Click
-        Dim Reponse As String
-        Reponse = MsgBox("Confirmez-vous le changement du tirage complet ?", MsgBoxStyle.YesNo, "Rejet du tirage")
-        If Reponse = MsgBoxResult.Yes Then
+        If MsgBox("Confirmez-vous le changement du tirage complet ?", MsgBoxStyle.YesNo, "Rejet du tirage") = MsgBoxResult.Yes Then
             FormA.LETTRESREMPLACEMENT = RRACK
             Me.Close()
         End If

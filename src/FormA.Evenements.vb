@@ -97,9 +97,7 @@ ControlError:
 	End Sub
 	
     Public Sub quitter_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles quitter.Click
-        Dim rep As MsgBoxResult
-        rep = MsgBox("Voulez-vous vraiment quitter ?", vbQuestion + vbYesNo, "Torbevel+")
-        If rep = vbNo Then
+        If MsgBox("Voulez-vous vraiment quitter ?", vbQuestion + vbYesNo, "Torbevel+") = vbNo Then
             Exit Sub
         End If
         ' The window state is not saved when minimized, so the next launch does not start

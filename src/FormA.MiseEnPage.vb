@@ -450,15 +450,12 @@ Partial Friend Class FormA
     Public Sub Init_dico()
         ' Each call builds new dictionary objects, replacing whatever Dico and DicoSimp held
         ' before.
-        Dim nomdico As String
         '-----------------------
-        nomdico = "ODS"
         Dico = New ClsDictionnaire
-        Dico.InitDictionnaire(nomdico)
+        Dico.InitDictionnaire("ODS")
 
-        nomdico = "SIM"
         DicoSimp = New ClsDictionnaire
-        DicoSimp.InitDictionnaire(nomdico)
+        DicoSimp.InitDictionnaire("SIM")
 
     End Sub
     '------------------------------------------------------------
@@ -466,12 +463,9 @@ Partial Friend Class FormA
         ' Cancel is copied from the event and written back at the end; leaving it False lets the
         ' form close.
         Dim Cancel As Boolean = eventArgs.Cancel
-        Dim CloseReason As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         '--------------------------------------------------------------------------
-        Dim s As String
 
-        s = "Voulez-vous vraiment quitter ?"
-        If MsgBox(s, MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Torbevel+") = MsgBoxResult.No Then
+        If MsgBox("Voulez-vous vraiment quitter ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Torbevel+") = MsgBoxResult.No Then
             Cancel = True
         Else
         End If
