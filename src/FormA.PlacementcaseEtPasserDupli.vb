@@ -193,7 +193,7 @@ Partial Friend Class FormA
         ' earlier call are not kept.
         HISTORIQUE(0, N, TOURSJOUEUR) = ""
 
-        Dim lettre As String, COLONNE As Short, i, CAS_MULT, J, NC As Short
+        Dim lettre As String, COLONNE As Short, i, J As Short
         Dim nbvoyelle, nbconsonne, nbjoker As Short
 
         For C = 0 To NBJETONTOTAL - 1
@@ -209,9 +209,7 @@ Partial Friend Class FormA
             End If
         Next C
 
-        NC = N - 1
-        CAS_MULT = NBJETONS
-        Call Affectationcase(NC)
+        Call Affectationcase(N - 1)
 
 
         J = N - 1
@@ -229,7 +227,7 @@ Partial Friend Class FormA
         HISTORIQUE(7, N - 1, TOURSJOUEUR) = HISTORIQUE(7, N - 2, TOURSJOUEUR)
 
         If BB = 2 Then
-            Call CaseEnabled(J, CAS_MULT)
+            Call CaseEnabled(J, NBJETONS)
 
 
             If TOURSJOUEUR > 1 Then
@@ -248,7 +246,7 @@ Partial Friend Class FormA
             ' highlighted. At counter 2, the round is settled, the rack is compacted and a new
             ' draw is made.
             If TOURSJOUEUR < 2 Then
-                Call CaseEnabled(J, CAS_MULT)
+                Call CaseEnabled(J, NBJETONS)
 
                 Call RangerSurRack()
 
@@ -311,12 +309,11 @@ Partial Friend Class FormA
                     If FIN_PARTIE Then FinPartie()
                 End If
             Else
-                Dim k As String
                 If TOURSJOUEUR = 2 Then
                     ' When neither player scored above zero this round, the board tiles go back to
                     ' the rack and the placed count is reset.
                     If SCORE(N - 1, 2) < 1 And SCORE(N - 1, 1) < 1 Then
-                        Call CaseEnabled(J, CAS_MULT)
+                        Call CaseEnabled(J, NBJETONS)
 
                         Call RangerSurRack()
                         NBJETONSPOSES = 0
@@ -336,16 +333,14 @@ Partial Friend Class FormA
                     Label1(2).ForeColor = System.Drawing.ColorTranslator.FromOle(COULEURINACTIF)
                     Label1(2).BackColor = System.Drawing.ColorTranslator.FromOle(FONDINACTIF)
                     ' When player 1 scored more than player 2 and above zero, the board tiles are
-                    ' returned and PoserCoupLePlusCher is called with k. On a positive tie,
+                    ' returned and PoserCoupLePlusCher is called for player 1. On a positive tie,
                     ' neither this nor the reset above runs.
                     If SCORE(N - 1, 2) < SCORE(N - 1, 1) And SCORE(N - 1, 1) > 0 Then
-                        Call CaseEnabled(J, CAS_MULT)
+                        Call CaseEnabled(J, NBJETONS)
 
                         Call RangerSurRack()
-                        ' k is a String, so 1 is passed as "1".
-                        k = 1
 
-                        Call PoserCoupLePlusCher(k)
+                        Call PoserCoupLePlusCher(1)
 
                     End If
                     Timer1.Enabled = False
