@@ -57,7 +57,6 @@ Partial Friend Class FormA
         If CHOIX_COULEUR_PERSO_FOND = True Then 'COULEURS DE FONDS PERSONALISEES
 
 
-            Dim CouleurTexte As Color = COULEUR_PERSO_TEXTE
 
             Label_Torbevel.ForeColor = COULEUR_PERSO_TEXTE
             CoupN.ForeColor = COULEUR_PERSO_TEXTE
@@ -176,7 +175,6 @@ Partial Friend Class FormA
     End Sub
     Sub col5()
         Dim I As Short
-        Dim d As Integer
         SetImageFond()
 
         CoupN.ForeColor = Color.Black
@@ -190,7 +188,6 @@ Partial Friend Class FormA
         ' In this theme only Label_Torbevel and the score labels take the custom text colour; CoupN,
         ' TRestantText, Label9 and Label12 stay black.
         If CHOIX_COULEUR_PERSO_FOND = True Then
-            Dim CouleurTexte As Color = COULEUR_PERSO_TEXTE
 
             Label_Torbevel.ForeColor = COULEUR_PERSO_TEXTE
 
@@ -225,7 +222,6 @@ Partial Friend Class FormA
         Label9.BackColor = Color.White
         Label12.BackColor = Color.White
         PictureSite.BackColor = Color.White
-        d = -2147483633
 
 
         Label14.ForeColor = ColorTranslator.FromOle(49152)
@@ -273,7 +269,6 @@ Partial Friend Class FormA
 
         If CHOIX_COULEUR_PERSO_FOND = True Then 'COULEURS DE FONDS PERSONALISEES
 
-            Dim CouleurTexte As Color = COULEUR_PERSO_TEXTE
             Label_Torbevel.ForeColor = COULEUR_PERSO_TEXTE
 
             For III = 0 To 29
@@ -358,7 +353,6 @@ Partial Friend Class FormA
 
         If CHOIX_COULEUR_PERSO_FOND = True Then 'COULEURS DE FONDS PERSONALISEES
 
-            Dim CouleurTexte As Color = COULEUR_PERSO_TEXTE
             Label_Torbevel.ForeColor = COULEUR_PERSO_TEXTE
 
             CoupN.ForeColor = COULEUR_PERSO_TEXTE
@@ -433,7 +427,6 @@ Partial Friend Class FormA
 
     Sub col1()
         Dim c As Short
-        Dim d As Integer
 
 
         SetImageFond()
@@ -449,7 +442,6 @@ Partial Friend Class FormA
         Next
         If CHOIX_COULEUR_PERSO_FOND = True Then 'COULEURS DE FONDS PERSONALISEES
 
-            Dim CouleurTexte As Color = COULEUR_PERSO_TEXTE
             Label_Torbevel.ForeColor = COULEUR_PERSO_TEXTE
 
             CoupN.ForeColor = COULEUR_PERSO_TEXTE
@@ -486,7 +478,6 @@ Partial Friend Class FormA
         Label9.BackColor = Color.Transparent
         Label12.BackColor = Color.Transparent
         PictureSite.BackColor = Color.Transparent
-        d = 12315357
 
 
         Line34.BackColor = ColorTranslator.FromOle(16777215)

@@ -318,8 +318,6 @@ Partial Friend Class FormA
             Label8(k).ForeColor = ColorTranslator.FromOle(128)
         Next
         If CHOIX_COULEUR_PERSO_FOND = True Then
-            Dim myColor As Color
-            myColor = COULEUR_PERSO_TEXTE
             Label_Torbevel.ForeColor = COULEUR_PERSO_TEXTE
             CoupN.ForeColor = COULEUR_PERSO_TEXTE
             TRestantText.ForeColor = COULEUR_PERSO_TEXTE

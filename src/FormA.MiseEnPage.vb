@@ -497,8 +497,7 @@ Partial Friend Class FormA
     '---------------------
     Public Sub col2()
         '--------------------
-        Dim l, i As Short
-        Dim Color_sauv As Color
+        Dim l As Short
 
         SetImageFond()
 
@@ -519,7 +518,6 @@ Partial Friend Class FormA
         ' stands in for all five Torbevel images. Otherwise only Torbevel1 is shown.
         If CHOIX_COULEUR_PERSO_FOND Then
             'COULEUR PERSO
-            Color_sauv = COULEUR_PERSO_TEXTE
             Label_Torbevel.ForeColor = COULEUR_PERSO_TEXTE
             CoupN.ForeColor = COULEUR_PERSO_TEXTE
             TRestantText.ForeColor = COULEUR_PERSO_TEXTE
