@@ -1,6 +1,6 @@
 Friend Class ClsMots
   Private TabResultat() As String
-  Private p As ClsPile
+  Private PileNoeuds As ClsPile
   Private StrJocker As String
   Private mDico As ClsDictionnaire
   Private PtrResultat As Integer
@@ -225,7 +225,7 @@ Friend Class ClsMots
             PtrMasque = PtrMasque + 1
             If Mid(StrMasque, PtrMasque, 1) <> "*" Then
               ' Consume a run of fixed mask letters without using any set letter, pushing each
-              ' parent node on p so the end of the call can pop back; the run stops at the next
+              ' parent node on PileNoeuds so the end of the call can pop back; the run stops at the next
               ' "*" or when the tree has no such child.
               Do
                 ChrI = Mid(StrMasque, PtrMasque, 1)
@@ -238,7 +238,7 @@ Friend Class ClsMots
                       AjouteListe(MotComplet, StrJocker)
                     End If
                   End If
-                  p.Push(PtrArbre)
+                  PileNoeuds.Push(PtrArbre)
                   PtrArbre = mDico.GetNoeud(PtrArbre, Ir)
                   ' When fixed letters fill the whole mask no slot is left for a set letter, so
                   ' the increment is undone and nothing is placed.
@@ -303,7 +303,7 @@ Friend Class ClsMots
                         AjouteListe(MotComplet, StrJocker)
                       End If
                     End If
-                    p.Push(PtrArbre)
+                    PileNoeuds.Push(PtrArbre)
                     PtrArbre = mDico.GetNoeud(PtrArbre, Ir)
                     If Len(MotComplet) < Len(StrMasque) Then
                       ChrI = Mid(StrMot, IntIdx, 1)
@@ -358,7 +358,7 @@ Friend Class ClsMots
         Do
           MotComplet = Left(MotComplet, Len(MotComplet) - 1)
           PtrMasque = PtrMasque - 1
-          p.Pop(PtrArbre)
+          PileNoeuds.Pop(PtrArbre)
           If MotComplet = "" Then
             Exit Do
           End If
@@ -432,9 +432,9 @@ Friend Class ClsMots
     Next
   End Sub
   Private Sub CreerPile()
-    p = New ClsPile
+    PileNoeuds = New ClsPile
     ' Room for 50 tree nodes, in slots 1 to 50.
-    p.InitPile(50)
+    PileNoeuds.InitPile(50)
   End Sub
   Public Sub New()
     MyBase.New()

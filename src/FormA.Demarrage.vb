@@ -98,11 +98,11 @@ Partial Friend Class FormA
 		Dim CHOIXCONFIG, CHOIXTYPEAFFICHAGE As String
 		Dim CHEMIN_ACCES1 As String
 
-		Dim ENVT2_2_1_64 As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData)
+		Dim DOSSIERLOCAL As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData)
 
 		'SI LE REPERTOIRE TORBEVEL SOUHAITE N'EXISTE PAS ON LE CREE AVEC CETTE BOUCLE SUIVANTE
-		If My.Computer.FileSystem.FileExists(ENVT2_2_1_64 & "\Torbevel\Parties") = False Then
-			Dim MON_DOSSIER As New System.IO.DirectoryInfo(ENVT2_2_1_64)
+		If My.Computer.FileSystem.FileExists(DOSSIERLOCAL & "\Torbevel\Parties") = False Then
+			Dim MON_DOSSIER As New System.IO.DirectoryInfo(DOSSIERLOCAL)
 			MON_DOSSIER.CreateSubdirectory("Torbevel\Parties")
 		End If
 		' Status 1 is the default; the checks below set it to 3 or 2.
