@@ -335,7 +335,7 @@ suivant:    nombre += 1
                 ' The pass is still recorded below. FIN_PARTIE is checked only after the history
                 ' is updated.
                 If NBPASSE >= 8 Then
-                    FinPartieSixPasser()
+                    FinPartieTropDePasses()
                 End If
                 N = N + 1
                 ' Copies the cumulated score forward from the same player's previous row. For

@@ -347,7 +347,7 @@ Partial Friend Class FormA
     ''' <summary>
     ''' Fin de partie après les tours passés que compte passer ; le chrono s'arrête avant la boîte.
     ''' </summary>
-    Public Sub FinPartieSixPasser()
+    Public Sub FinPartieTropDePasses()
         Timer1.Enabled = False
         MyMsgbox("Trop de tours passés : la partie s'arrête", "Torbevel+")
         ArreterPartie()
