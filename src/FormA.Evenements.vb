@@ -261,11 +261,6 @@ ControlError:
 
 
     Private Sub rack_MouseDown(ByVal eventSender As Object, ByVal eventArgs As MouseEventArgs) Handles Rack.MouseDown
-        ' MouseButtons.Left is &H100000, so integer division gives the old button codes: Left 1,
-        ' Right 2, Middle 4.
-        Dim Button As Short = eventArgs.Button \ &H100000  '&H100000 = 1048576 
-        ' Keys.Shift is &H10000, so Shift gives 1, Control 2 and Alt 4, the old shift-state codes.
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000  '&H10000 = 65536 
         Dim X As Single = eventArgs.X
         Dim Y As Single = eventArgs.Y
         Dim Index As Short = Rack.GetIndex(DirectCast(eventSender, PictureBox))
