@@ -1,6 +1,6 @@
 Partial Friend Class Form2
 	Inherits System.Windows.Forms.Form
-#Region "Windows フォーム デザイナーによって生成されたコード "
+#Region "Windows Form Designer generated code "
 	Public WithEvents _Image5_0 As System.Windows.Forms.PictureBox
 	Public WithEvents _Image4_2 As System.Windows.Forms.PictureBox
 	Public WithEvents _Image4_1 As System.Windows.Forms.PictureBox
