@@ -766,11 +766,11 @@ ControlError:
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim dtc As Single
+        Dim debutEchange As Single
         If PauseChrono.Checked = True Then
             SPause()
         End If
-        dtc = VB.DateAndTime.Timer
+        debutEchange = VB.DateAndTime.Timer
         Timer1.Enabled = False
         JouerSons("Passer")
         If ChangerLettre(False) = "OK" Then
@@ -781,7 +781,7 @@ ControlError:
         Else
             ' When the exchange does not go through, the chrono start moves forward by the time
             ' spent in it. A 12 s exchange adds 12 s back to the thinking time.
-            DEBUTCHRONO = DEBUTCHRONO + (VB.DateAndTime.Timer - dtc)
+            DEBUTCHRONO = DEBUTCHRONO + (VB.DateAndTime.Timer - debutEchange)
         End If
 
         ' The timer restarts only if the chrono option is on.
