@@ -116,7 +116,7 @@ ControlError:
     ''' slot is LARGEURJETON - 1 pixels wide, counted from GAUCHEDURACK.
     ''' </summary>
     Private Sub Rack_DragDrop1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Rack.DragDrop
-        Dim I, j, i1, j1, K, i2, i3, l, m, n As Short
+        Dim I, j, i1, j1, K, i2, i3, caseRemplie, emplacement, jeton As Short
         Dim Index As Short
         Dim jetonDeCase(7) As Short
         Dim caseCible, caseOrigine As Short
@@ -147,10 +147,10 @@ ControlError:
                 If caseOrigine <> caseCible Then
                     ' Builds a map from slot to tile index for every tile at rack height, so
                     ' neighbours can be shifted by slot.
-                    For n = 0 To 101
-                        If TESTJETONSURRACK(n, HAUTDURACK) Then
-                            j5 = CShort((Rack(n).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
-                            jetonDeCase(j5) = n
+                    For jeton = 0 To 101
+                        If TESTJETONSURRACK(jeton, HAUTDURACK) Then
+                            j5 = CShort((Rack(jeton).Left - GAUCHEDURACK) / (LARGEURJETON - 1))
+                            jetonDeCase(j5) = jeton
                         End If
                     Next
 
@@ -164,19 +164,19 @@ ControlError:
                     ' The target tile moves one slot toward the freed origin. The run of tiles
                     ' next to it moves too, until the first free slot, which becomes taken.
                     If (caseOrigine < caseCible) Then
-                        l = 0
-                        For m = caseCible - 1 To caseOrigine + 1 Step -1
-                            ' l stops the shift once a free slot has been filled, so only one
+                        caseRemplie = 0
+                        For emplacement = caseCible - 1 To caseOrigine + 1 Step -1
+                            ' caseRemplie stops the shift once a free slot has been filled, so only one
                             ' contiguous run moves.
-                            If l = 1 Then Exit For
-                            If (PLACE(m, NUMRACK) = 1) Then
-                                If (PLACE(m - 1, NUMRACK) = 0) Then
-                                    PLACE(m - 1, NUMRACK) = 1
-                                    l = 1
+                            If caseRemplie = 1 Then Exit For
+                            If (PLACE(emplacement, NUMRACK) = 1) Then
+                                If (PLACE(emplacement - 1, NUMRACK) = 0) Then
+                                    PLACE(emplacement - 1, NUMRACK) = 1
+                                    caseRemplie = 1
                                 End If
-                                Rack(jetonDeCase(m)).Left -= LARGEURJETON - 1
+                                Rack(jetonDeCase(emplacement)).Left -= LARGEURJETON - 1
 
-                                Rack(jetonDeCase(m)).Refresh()
+                                Rack(jetonDeCase(emplacement)).Refresh()
                                 JouerSons("deplacement")
                             Else
                                 Exit For
@@ -187,15 +187,15 @@ ControlError:
 
                         PLACE(caseCible - 1, NUMRACK) = 1
                     Else
-                        l = 0
-                        For m = caseCible + 1 To caseOrigine - 1
-                            If l = 1 Then Exit For
-                            If (PLACE(m, NUMRACK) = 1) Then
-                                If (PLACE(m + 1, NUMRACK) = 0) Then
-                                    PLACE(m + 1, NUMRACK) = 1
-                                    l = 1
+                        caseRemplie = 0
+                        For emplacement = caseCible + 1 To caseOrigine - 1
+                            If caseRemplie = 1 Then Exit For
+                            If (PLACE(emplacement, NUMRACK) = 1) Then
+                                If (PLACE(emplacement + 1, NUMRACK) = 0) Then
+                                    PLACE(emplacement + 1, NUMRACK) = 1
+                                    caseRemplie = 1
                                 End If
-                                Rack(jetonDeCase(m)).Left += LARGEURJETON - 1
+                                Rack(jetonDeCase(emplacement)).Left += LARGEURJETON - 1
                             Else
                                 Exit For
                             End If
@@ -213,9 +213,9 @@ ControlError:
             Else
                 ' Puts the tile in the first free slot from the left. If all seven slots are
                 ' taken, nothing moves and the board cell is not cleared.
-                For m = 0 To 6
-                    If PLACE(m, NUMRACK) = 0 Then
-                        Rack(K).Left = GAUCHEDURACK + m * (LARGEURJETON - 1)
+                For emplacement = 0 To 6
+                    If PLACE(emplacement, NUMRACK) = 0 Then
+                        Rack(K).Left = GAUCHEDURACK + emplacement * (LARGEURJETON - 1)
                         Rack(K).Top = HAUTDURACK
                         Rack(K).Refresh()
                         JouerSons("deplacement")
