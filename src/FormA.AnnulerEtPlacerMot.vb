@@ -266,16 +266,16 @@ Partial Friend Class FormA
 	End Sub
 	
 	Private Sub Button6_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-		Dim llI, llJ As Short
+		Dim i, j As Short
 		
-		For llI = 1 To 15
-			For llJ = 1 To 15
+		For i = 1 To 15
+			For j = 1 To 15
 				' Debugging aid: lists each filled cell of B with its coordinates.
-				If B(llI, llJ) <> "" Then
-					MsgBox(Str(llI) & "  " & Str(llJ) & "  " & B(llI, llJ))
+				If B(i, j) <> "" Then
+					MsgBox(Str(i) & "  " & Str(j) & "  " & B(i, j))
 				End If
-			Next llJ
-		Next llI
+			Next j
+		Next i
 	End Sub
 
     'jouer les sons
