@@ -235,6 +235,7 @@ Partial Class Options1
         '
         Me.ComboGrille.BackColor = System.Drawing.SystemColors.Window
         Me.ComboGrille.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ComboGrille.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboGrille.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!)
         Me.ComboGrille.ForeColor = System.Drawing.SystemColors.WindowText
         Me.ComboGrille.IntegralHeight = False

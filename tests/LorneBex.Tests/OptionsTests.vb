@@ -79,6 +79,22 @@ Public Class OptionsTests
   End Sub
 
   <Fact>
+  Public Sub ALayoutChosenWithTheKeyboardIsTheNewGames()
+    Dim Main = StartProgram()
+    Run(Sub()
+          ' The list opened, Down twice (Carrefour), Return, as a user does; then OK and Yes.
+          Preferences(Main.GrilleToolStripMenuItem, Sub(Dialogue)
+                                                      Dialogue.ComboGrille.Focus()
+                                                      Dialogue.ComboGrille.DroppedDown = True
+                                                      Pump(200)
+                                                      SendKeys.SendWait("{DOWN}{DOWN}{ENTER}")
+                                                      Pump(200)
+                                                    End Sub)
+          Assert.Equal({"2", "2"}, {CStr(Main.TYPEDEPLATEAU), GetSetting("Autostat", "Layout", "CP")})
+        End Sub)
+  End Sub
+
+  <Fact>
   Public Sub ALevelLabelSetsTheComputersLevel()
     Dim Main = StartProgram()
     Run(Sub()
